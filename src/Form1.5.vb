@@ -1,0 +1,322 @@
+Option Strict Off
+Option Explicit On
+
+Imports System.IO
+
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Shared WM_QUERYENDSESSION As Integer = &H11
+    Shared WM_FORMCONTROLMENU As Integer = &H10
+
+    ''' <summary>
+    ''' Records each message ID before the base class handles it, so the last message received can
+    ''' be read from m_iMessage afterwards.
+    ''' </summary>
+    Protected Overrides Sub WndProc(ByRef m As Message)
+        m_iMessage = m.Msg
+        MyBase.WndProc(m)
+    End Sub
+
+    Private Sub ImportDataToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImportDataToolStripMenuItem.Click
+
+
+        'Import Data Into Array
+        graph_printing.ShowGrid = True
+        ImportData.ImportDataCPS()
+
+
+        CheckBox1.CheckState = CheckState.Checked
+        CheckBox2.CheckState = CheckState.Unchecked
+
+        NumericUpDown3.Value = 3000
+
+        'True value of the time constant to convert cps to counts
+        delays.delay_s(2)
+        CheckBox3.Checked = My.Settings.ChkBox3
+        graph_printing.PageOrientation = My.Settings.pOrientation
+        graph_printing.GraphDetails = My.Settings.gDetails
+
+        ' Any error from here on jumps to the end, so no later step runs.
+        On Error GoTo enndd
+        With draw_graph
+            .PlottingTask = "Raw"
+        End With
+
+        If CheckBox1.CheckState = CheckState.Checked Then
+            '...draw the graph of raw data...
+            draw_graph.DrawGraphRaw()
+            mouse_move_events.kAlpha1()
+        End If
+
+        If CheckBox2.CheckState = CheckState.Checked Then
+            '...draw the graph of custom database...
+            draw_graph.DrawGraphCustom()
+            mouse_move_events.kAlpha1()
+        End If
+
+        On Error GoTo enndd
+        Dim chrs As String = "trim_chrs.dat"
+        Dim str As Object
+        Dim traingKetters As Object
+
+        Const ForReading As Integer = 1
+        Dim str1 As StreamWriter
+        ' The path is written to a scratch file and read back with a length limit, which drops the
+        ' last four characters. For example, "C:\d\s1.txt" (11 characters) reads back as "C:\d\s1"
+        ' (7).
+        str1 = New StreamWriter(chrs)
+        str1.WriteLine(draw_graph.FileName)
+        str1.Close()
+        Dim deElen As Integer
+        deElen = draw_graph.FileName.Length
+        Dim kM As Integer
+        ' A path shorter than four characters makes kM negative, and the resulting error ends the
+        ' import at enndd.
+        kM = (deElen.ToString) - 4
+
+        traingKetters = CreateObject("Scripting.FileSystemObject")
+        str = traingKetters.OpenTextFile(chrs, ForReading)
+
+        ' FileNameWE becomes the base name for the ".smo" and ".bal" files, so the smoothing and
+        ' baseline steps depend on an import having run first.
+        FileNameWE = str.read(kM)
+        FileClose(1)
+
+        PictureBox1.BackgroundImage = Nothing
+        PictureBox2.BackgroundImage = Nothing
+        File.Delete(chrs)
+
+enndd:
+    End Sub
+
+    Private Sub Smoothing_BarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SmoothingToolStripMenuItem.Click
+        TabControl1.SelectTab(0)
+    End Sub
+
+    Private Sub bSmoothing_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bSmoothing.Click
+        FileType = "smo"
+        Dim FileLoc As String
+        Dim SmoFactor2 As Integer
+        Dim cps4Smoo As Single
+        Dim X, j, k, Beta, CountiCounti As Integer
+        ' smoFactor must hold an integer. CType throws on text that is not a number.
+        SmoFactor2 = CType(smoFactor.Text, Integer)
+
+        Beta = SmoFactor2
+
+        CountiCounti = XPLOT_2021.draw_graph.nS
+
+        FileLoc = FileNameWE + ".smo"
+        FileOpen(1, FileLoc, OpenMode.Output)
+
+        'Write file for smoothing
+
+        For X = 1 To CountiCounti
+            ' Forward moving average: each row X gets the rounded mean of points X to X+Beta-1.
+            ' With Beta 3 and counts 10, 20, 30, row X gets 20.
+            If CountiCounti - X >= Beta Then
+                cps4Smoo = 0
+                For j = X To Beta + X - 1
+                    cps4Smoo = cps4Smoo + XPLOT_2021.draw_graph.rawCPS(j)
+                Next j
+                cps4Smoo = Math.Round(cps4Smoo / Beta, 0)
+                ' Print adds no line break of its own, so vbCrLf ends each row.
+                Print(1, XPLOT_2021.draw_graph.Angle(X), XPLOT_2021.draw_graph.dSpacing(X), cps4Smoo, vbCrLf)
+
+            Else
+                Exit For
+            End If
+
+        Next X
+
+        ' The loop exits at X = nS-Beta+1. The last Beta rows all share one average of points X to
+        ' nS, so the file still has nS rows.
+        cps4Smoo = 0
+        For j = X To Beta + X - 1
+            cps4Smoo = cps4Smoo + XPLOT_2021.draw_graph.rawCPS(j)
+        Next j
+        cps4Smoo = Math.Round(cps4Smoo / Beta, 0)
+
+        For k = X To Beta + X - 1
+            Print(1, XPLOT_2021.draw_graph.Angle(k), XPLOT_2021.draw_graph.dSpacing(k), cps4Smoo, vbCrLf)
+        Next k
+        FileClose(1)
+
+        With XPLOT_2021.draw_graph
+            .PlottingTask = "Smoothing"
+            .DrawForSmoBl()
+        End With
+    End Sub
+
+    Private Sub bBaseline_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bBaseline.Click
+        Dim bgSel, k2 As Single
+        Dim FileLoc As String
+        Dim cpsPre, cpsPst As Single
+        Dim intPre, Intpst As Single
+
+        Dim fn As DirectoryInfo = New DirectoryInfo("D:\XPLOT v8.21")
+        FileType = "bal"
+
+        ' Seeds Rnd from the timer, so the baseline noise differs on each run.
+        Randomize()
+        If fn.Exists Then
+
+        Else
+            fn.Create()
+        End If
+
+
+        FileLoc = (FileNameWE & ".bal")
+
+        tRemarks.Text = FileLoc
+
+        '..if Baseline is to be drawn by Background Level
+        Dim DataLast As Integer = 1
+        Dim bgCountsNo As Integer
+
+        bgCountsNo = CType(BackgroundLevel.Text, Integer)
+
+        ' Noise ceilings come from the plot maximum. With YmaxPublic 12000 and a level of 10,
+        ' intPre is 300 and Intpst is 200. Int(intPre*Rnd()) lies in 0 to intPre-1.
+        intPre = (XPLOT_2021.draw_graph.YmaxPublic / (4 * bgCountsNo))
+        Intpst = (XPLOT_2021.draw_graph.YmaxPublic / (6 * bgCountsNo))
+        FileOpen(1, FileLoc, OpenMode.Output)
+
+        ' DataLast is never reset, so each region resumes where the previous one stopped. Regions
+        ' are therefore handled correctly only in ascending angle order.
+        For bgSel = DataLast To BGSelect
+            ' A left marker without a right one stops processing. Rows already written stay in the
+            ' file, and that partial file is still plotted.
+            If PAL(bgSel) > 0 And PAR(bgSel) = 0 Then
+                GoTo kof
+            End If
+
+            '..load data
+            For DataLast = DataLast To XPLOT_2021.draw_graph.nS
+                If XPLOT_2021.draw_graph.Angle(DataLast) <= PAL(bgSel) Then
+                    cpsPre = Math.Abs(Int(intPre * Rnd()))
+                    Print(1, XPLOT_2021.draw_graph.Angle(DataLast), XPLOT_2021.draw_graph.dSpacing(DataLast), cpsPre, vbCrLf)
+                    XPLOT_2021.draw_graph.ps_CPS(DataLast) = cpsPre
+                End If
+
+                '   ...store back ground (except the peaks)...
+                If XPLOT_2021.draw_graph.Angle(DataLast) > PAL(bgSel) And XPLOT_2021.draw_graph.Angle(DataLast) <= PAR(bgSel) Then
+                    ' Inside a region, the raw count is kept, shifted by noise and by PIL for that
+                    ' region, and made non-negative.
+                    cpsPst = Math.Abs(XPLOT_2021.draw_graph.rawCPS(DataLast) + Int((Intpst * Rnd()) - PIL(bgSel)))
+                    Print(1, XPLOT_2021.draw_graph.Angle(DataLast), XPLOT_2021.draw_graph.dSpacing(DataLast), cpsPst, vbCrLf)
+                    XPLOT_2021.draw_graph.ps_CPS(DataLast) = cpsPst
+                End If
+
+                ' The first point past PAR is not written here. The next region, or the tail loop,
+                ' starts from it.
+                If XPLOT_2021.draw_graph.Angle(DataLast) > PAR(bgSel) Then GoTo NextPeak
+            Next DataLast
+NextPeak:
+        Next bgSel
+
+        ' Points after the last region get pure noise. If the inner loop ran to nS, DataLast is
+        ' nS+1 and this loop is empty.
+        For k2 = DataLast To XPLOT_2021.draw_graph.nS
+            cpsPre = Math.Abs(Int(intPre * Rnd()))
+            Print(1, XPLOT_2021.draw_graph.Angle(k2), XPLOT_2021.draw_graph.dSpacing(k2), cpsPre, vbCrLf)
+            XPLOT_2021.draw_graph.ps_CPS(k2) = cpsPre
+        Next k2
+        GoTo jl
+
+kof:
+        Dim msg As String
+        msg = "Error!!! Invalid input. Can not proceed."
+        MsgBox(msg, , "CalroVan Pakistan")
+
+jl:
+        FileClose(1)
+        ' Reset so the next baseline starts with no regions selected.
+        BGSelect = 0
+        draw_graph.PlottingTask = "BaseLine"
+        draw_graph.DrawForSmoBl()
+
+        pk_bg = ""
+        Crosshr = "NO" 'for ploting cross-hair or not.
+
+    End Sub
+
+    Private Sub PeakSearch_BarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PeakSearch_BarToolStripMenuItem.Click
+        TabControl1.SelectTab(2)
+    End Sub
+
+    Private Sub Exit_BarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Exit_BarToolStripMenuItem.Click
+        Dim r As DialogResult
+
+        r = MsgBox("Are you sure you want to close XPLOT v8.21 Application?", MsgBoxStyle.YesNo, "XPLOT v8.21")
+        If r = DialogResult.Yes Then
+
+            ProgressBar1.Visible = True
+            ProgressBar1.Visible = True
+            Dim i As Integer
+            ' 200 steps of 10 ms hold the close for about two seconds before the forms are
+            ' disposed.
+            For i = 1 To 200
+                delay_ms(10)
+                Me.ProgressBar1.Value = i
+            Next
+            ProgressBar1.Visible = False
+            ' Close other forms
+            Form2.Dispose()
+            Form3.Dispose()
+            Form4.Dispose()
+            Me.Dispose()
+
+        Else
+            Exit Sub
+        End If
+
+    End Sub
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' All menus stay disabled except Exit, and the login form is shown on top.
+        FileToolStripMenuItem.Enabled = False
+        ViewToolStripMenuItem.Enabled = False
+        EditToolStripMenuItem.Enabled = False
+        ProcessesToolStripMenuItem.Enabled = False
+        OptionsToolStripMenuItem.Enabled = False
+        ToolsToolStripMenuItem.Enabled = False
+        HelpToolStripMenuItem.Enabled = False
+        Print_BarToolStripMenuItem.Enabled = False
+        Exit_BarToolStripMenuItem.Enabled = True
+        TabControl1.Enabled = False
+        label_arry()
+
+        tb_psWidth.Text = 5
+        tb_psHeight.Text = 5
+
+        LoginForm1.Show()
+        LoginForm1.TopMost = True
+
+        'obtain some properties from last session
+        munContextMenu_get()
+        'Sub routine in startup_settings.vb...
+        show_grid()
+
+
+        ' Indexes 1 to 72 must exist in each of the four label arrays.
+        For cou As Integer = 1 To 72
+            XPLOT_2021.set_label_arry.LAda(cou).Font = New Font("Verdana", 8, FontStyle.Regular)
+            XPLOT_2021.set_label_arry.LAdc(cou).Font = New Font("Verdana", 8, FontStyle.Regular)
+            XPLOT_2021.set_label_arry.LAdi(cou).Font = New Font("Verdana", 8, FontStyle.Regular)
+            XPLOT_2021.set_label_arry.LAds(cou).Font = New Font("Verdana", 8, FontStyle.Regular)
+        Next cou
+
+    End Sub
+
+    Private Sub SavePeakSearchDataToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SavePeakSearchDataToolStripMenuItem.Click
+        ExportData()
+
+    End Sub
+
+    Private Sub ModifyTitleToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        TabControl1.SelectTab(8)
+    End Sub
+
+End Class
