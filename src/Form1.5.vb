@@ -39,9 +39,7 @@ Partial Public Class Form1
 
         ' Any error from here on jumps to the end, so no later step runs.
         On Error GoTo enndd
-        With draw_graph
-            .PlottingTask = "Raw"
-        End With
+        draw_graph.PlottingTask = "Raw"
 
         If CheckBox1.CheckState = CheckState.Checked Then
             '...draw the graph of raw data...
@@ -143,10 +141,8 @@ enndd:
         Next k
         FileClose(1)
 
-        With XPLOT_2021.draw_graph
-            .PlottingTask = "Smoothing"
-            .DrawForSmoBl()
-        End With
+        XPLOT_2021.draw_graph.PlottingTask = "Smoothing"
+        XPLOT_2021.draw_graph.DrawForSmoBl()
     End Sub
 
     Private Sub bBaseline_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bBaseline.Click

@@ -317,11 +317,59 @@ ErrorHandler:
     End Sub
 
     Private Sub CheckBox4_click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox4.Click
-        kAlpha2()
+        kBeta()
     End Sub
 
     Private Sub CheckBox6_click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox6.Click
+        kAlpha2()
+    End Sub
+
+    Private Sub CheckBox5_click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox5.Click
+        Crosshr = If(CheckBox5.Checked, "YES", "NO")
+        PictureBox1.Invalidate()
+    End Sub
+
+    Private Sub bUncheck_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles bUncheck.Click
+        CheckBox3.Checked = False
+        CheckBox4.Checked = False
+        CheckBox5.Checked = False
+        CheckBox6.Checked = False
+        kAlpha1()
+        kAlpha2()
         kBeta()
+        Crosshr = "NO"
+    End Sub
+
+    ' The mouse position over the graph, kept for the pointers and the background choice.
+    Private Sub PictureBox1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseMove, PictureBox1.MouseDown
+        pb1_x1 = e.X
+        pb1_y1 = e.Y
+        MoveOverGraph(e.X, e.Y)
+    End Sub
+
+    Private Sub PictureBox1_PaintLines(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBox1.Paint
+        DrawLines(e.Graphics, PictureBox1.Width, PictureBox1.Height)
+    End Sub
+
+    Dim keptCrosshr As String
+    Dim keptLineX() As Integer
+
+    ''' <summary>
+    ''' Takes the crosshairs and pointer lines off the graph, as for a screen copy, keeping which
+    ''' were on; getback_crosshr_with_status puts them back.
+    ''' </summary>
+    Public Sub rmv_crosshr_with_status()
+        keptCrosshr = Crosshr
+        keptLineX = lineX.Clone()
+        Crosshr = "NO"
+        lineX = New Integer() {-1, -1, -1, -1}
+        PictureBox1.Refresh()
+    End Sub
+
+    Public Sub getback_crosshr_with_status()
+        Crosshr = keptCrosshr
+        lineX = keptLineX
+        PictureBox1.Refresh()
     End Sub
 
     Private Sub Exit_FileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Exit_FileToolStripMenuItem.Click
@@ -524,6 +572,13 @@ EndHere:
         wAlpha2.Text = "(" + tAlpha2.Text + ")"
         wBeta.Text = "(" + tBeta.Text + ")"
         lambda_alpha2 = CSng(tAlpha2.Text)
+    End Sub
+
+    Private Sub tBeta_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tBeta.TextChanged
+        wAlpha1.Text = "(" + tAlpha1.Text + ")"
+        wAlpha2.Text = "(" + tAlpha2.Text + ")"
+        wBeta.Text = "(" + tBeta.Text + ")"
+        lambda_beta = CSng(tBeta.Text)
     End Sub
 
 End Class

@@ -190,9 +190,9 @@ Public Class Form2
         ' to 100 fit the bar's default range of 0 to 100.
         For I = 1 To 100
             Dim t, n
-            t = Timer
+            t = DateAndTime.Timer
             n = t + 0.01
-            Do While Timer < n
+            Do While DateAndTime.Timer < n
 
             Loop
             ' DoEvents lets the bar repaint during the busy wait.

@@ -34,6 +34,12 @@ Partial Module graph_printing
     Public wL(72) As Integer
     Public wR(72) As Integer
 
+    ' Peak table kept by the landscape peak search, sized like its local pk arrays.
+    Public pkAngleNew(1000), pkSpNewPublic(1000), pkHWDPublic(1000) As Single
+    Public pkCpsPublic(1000), pkWL(1000), pkWR(1000) As Integer
+    ' Characters skipped at the start of printed label texts (Mid$(text, f + 1)).
+    Dim f, g As Integer
+
 
     Public Sub with_details()
 

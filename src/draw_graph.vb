@@ -10,7 +10,7 @@ Module draw_graph
     Public Ymax, LimitX, pSearchCounter As Integer
     Public FileName As String
     Public nS, YmaxPublic As Integer
-    Public lambda_alpha1 As Single
+    Public lambda_alpha1, lambda_alpha2, lambda_beta As Single
     Public PlottingTask As String
 
     ''' <summary>

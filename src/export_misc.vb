@@ -50,8 +50,8 @@ Module export_misc
         Dim t0 As Object
         ' Timer counts seconds, so this spins about one second; DoEvents then handles pending
         ' messages, so the crosshair removal can be repainted before the screen is copied.
-        t0 = Timer
-        Do While Timer < t0 + 1
+        t0 = DateAndTime.Timer
+        Do While DateAndTime.Timer < t0 + 1
         Loop
         Application.DoEvents()
         memoryGraphics = Form1.CreateGraphics()
@@ -104,9 +104,9 @@ Module export_misc
 
         ' This is the same one-second pause and message pump as in the image export.
         Dim t0 As Object
-        t0 = Timer
+        t0 = DateAndTime.Timer
 
-        Do While Timer < t0 + 1
+        Do While DateAndTime.Timer < t0 + 1
         Loop
         Application.DoEvents()
 
