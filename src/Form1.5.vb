@@ -315,4 +315,101 @@ jl:
         TabControl1.SelectTab(8)
     End Sub
 
+    Private Sub BaselineStrippingToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BaselineStrippingToolStripMenuItem.Click
+        TabControl1.SelectTab(1)
+    End Sub
+
+    Private Sub XraySouceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles XraySouceToolStripMenuItem.Click
+        TabControl1.SelectTab(3)
+    End Sub
+
+    Private Sub ModifyXYScalesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ModifyXYScalesToolStripMenuItem.Click
+        TabControl1.SelectTab(4)
+    End Sub
+
+    Private Sub PointersAndCrosshairsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PointersAndCrosshairsToolStripMenuItem.Click
+        TabControl1.SelectTab(5)
+    End Sub
+
+    Private Sub ExportGraphToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExportGraphToolStripMenuItem.Click
+        ExportGraphAsImage()
+    End Sub
+
+    Private Sub ExportASCIIDataToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExportASCIIDataToolStripMenuItem.Click
+        ExportAsciiData()
+    End Sub
+
+    Private Sub MultipleGraphsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MultipleGraphsToolStripMenuItem.Click
+        Form2.Show()
+    End Sub
+
+    Private Sub PrintGraph_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintGraph_BarToolStripMenuItem.Click, PrintGraph_FileToolStripMenuItem.Click
+        without_details()
+    End Sub
+
+    Private Sub PrintGraphWithData_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintGraphWithData_BarToolStripMenuItem.Click, PrintGraphWithData_FileToolStripMenuItem.Click
+        with_details()
+    End Sub
+
+    Private Sub PortraitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PortraitToolStripMenuItem.Click
+        graph_printing.PageOrientation = "Portrait"
+        My.Settings.pOrientation = graph_printing.PageOrientation
+    End Sub
+
+    Private Sub LandscapeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LandscapeToolStripMenuItem.Click
+        graph_printing.PageOrientation = "Landscape"
+        My.Settings.pOrientation = graph_printing.PageOrientation
+    End Sub
+
+    ''' <summary>
+    ''' Shows the defaults that DrawGraphRaw reads (the angle shift, then the rounding digits of
+    ''' XML angles) and writes the changed values back; a cancelled entry changes nothing.
+    ''' </summary>
+    Private Sub DefaultSettingsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DefaultSettingsToolStripMenuItem.Click
+        Dim PathName As String = "C:\XRD\def_Settings.dat"
+        Dim shift As Single = 0
+        Dim digits As Integer = 4
+        If File.Exists(PathName) Then
+            FileOpen(3, PathName, OpenMode.Input, OpenAccess.Read)
+            Input(3, shift)
+            Input(3, digits)
+            FileClose(3)
+        End If
+        Dim newShift As String = InputBox("Angle shift (2-Theta) added to every imported angle:", "XPLOT v8.21", shift)
+        If Not IsNumeric(newShift) Then Exit Sub
+        Dim newDigits As String = InputBox("Rounding digits for XML angles:", "XPLOT v8.21", digits)
+        If Not IsNumeric(newDigits) Then Exit Sub
+        Directory.CreateDirectory(Path.GetDirectoryName(PathName))
+        FileOpen(3, PathName, OpenMode.Output)
+        WriteLine(3, CSng(newShift))
+        WriteLine(3, CInt(newDigits))
+        FileClose(3)
+    End Sub
+
+    ''' <summary>
+    ''' Crystallite size of each peak in the peak table by Scherrer's equation,
+    ''' D = 0.9 lambda / (FWHM in radians x cos theta).
+    ''' </summary>
+    Private Sub ParticleSizeToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ParticleSizeToolStripMenuItem1.Click
+        Dim report As String = ""
+        For index As Integer = 1 To 72
+            If set_label_arry.LAda(index).Text = "" Then Exit For
+            Dim twoTheta As Single = set_label_arry.LAda(index).Text
+            Dim fwhm As Single = set_label_arry.LAdi(index).Text
+            Dim size As Double = 0.9 * lambda_alpha1 / (fwhm / Radian * Math.Cos(twoTheta / 2 / Radian))
+            report = report & "2-Theta " & twoTheta & ":  D = " & Math.Round(size, 1) & " " & ChrW(197) & vbCrLf
+        Next index
+        If report = "" Then report = "No peaks: run the Peak Search first."
+        MsgBox(report, , "XPLOT v8.21")
+    End Sub
+
+    Private Sub HelpToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripMenuItem.Click
+        HelpText = "File > Import Data File reads a scan (.dat, .xml, .smo or .bal) and plots it." & vbCrLf & _
+            "Processes: Smoothing, Baseline / Stripping (right-click the graph to choose background regions, left then right) and Peak Search, each on its tab." & vbCrLf & _
+            "View: Pointers and Crosshairs, Grid and Peak Labels." & vbCrLf & _
+            "Options: X-ray Source, peak label Font / Color, graph Color Settings, Custom Plotting and Multiple Graphs." & vbCrLf & _
+            "File: Export Graph (image), Export ASCII Data, Save Peak Search Data, Page Setup and Print."
+        MsgBox(HelpText, , "XPLOT v8.21")
+    End Sub
+
 End Class
