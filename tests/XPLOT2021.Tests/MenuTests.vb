@@ -1,0 +1,87 @@
+Public Class MenuTests
+
+    <Fact>
+    Public Sub ExportAsciiDataWritesTheScanThatReimports()
+        Run(Sub()
+                Imported()
+                Dim exported = Path.Combine(Folder, "exported.dat")
+                Answer(FileDialog(exported, "Save"))
+                Main1.ExportASCIIDataToolStripMenuItem.PerformClick()
+                Dim rows = File.ReadAllLines(exported)
+                Assert.Equal(500, rows.Length)
+                Assert.Equal({20.0, 50}, rows(0).Split({" "c}, StringSplitOptions.RemoveEmptyEntries).Select(Function(v) Val(v)))
+                Import(exported)
+                Assert.Equal(500, draw_graph.nS)
+                Assert.Equal(Counts(25), draw_graph.rawCPS(251))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ExportGraphSavesThePanelAsAnImage()
+        Run(Sub()
+                Imported()
+                Dim image = Path.Combine(Folder, "graph.jpg")
+                Tick(Main1.CheckBox5, True)
+                Answer(FileDialog(image, "Save"))
+                Main1.ExportGraphToolStripMenuItem.PerformClick()
+                Using saved = Drawing.Image.FromFile(image)
+                    Assert.Equal(Main1.Panel1.Size, saved.Size)
+                    Assert.Equal(Imaging.ImageFormat.Jpeg.Guid, saved.RawFormat.Guid)
+                End Using
+                Assert.Equal("YES", mouse_move_events.Crosshr)
+                Main1.PointersAndCrosshairsToolStripMenuItem.PerformClick()
+                Main1.bUncheck.PerformClick()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DefaultSettingsWritesTheShiftThatTheNextImportApplies()
+        Run(Sub()
+                Dim settings = Path.Combine(Folder, "C:", "XRD", "def_Settings.dat")
+                Dim shipped = File.ReadAllText(settings)
+                Try
+                    LogIn()
+                    Answer(Typed(Nothing))
+                    Main1.DefaultSettingsToolStripMenuItem.PerformClick()
+                    Assert.Equal(shipped, File.ReadAllText(settings))
+                    Answer(Typed("0.5"), Typed("3"))
+                    Main1.DefaultSettingsToolStripMenuItem.PerformClick()
+                    Assert.Equal({"0.5", "3"}, File.ReadAllLines(settings))
+                    Imported()
+                    Assert.Equal(20.5F, draw_graph.Angle(1))
+                Finally
+                    File.WriteAllText(settings, shipped)
+                End Try
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ParticleSizeGivesTheScherrerSizeOfEachPeak()
+        Run(Sub()
+                Imported()
+                Main1.PeakSearch_BarToolStripMenuItem.PerformClick()
+                PeakSearched()
+                Dim fwhm = CDbl(set_label_arry.LAdi(1).Text)
+                Dim size = 0.9 * draw_graph.lambda_alpha1 / (fwhm / draw_graph.Radian * Math.Cos(25 / 2 / draw_graph.Radian))
+                Dim message As String = Nothing
+                Answer(Sub(d)
+                           message = MessageText(d)
+                           Press(d, "OK")
+                       End Sub)
+                Main1.ParticleSizeToolStripMenuItem1.PerformClick()
+                Assert.StartsWith("2-Theta 25:  D = " & Math.Round(size, 1), message)
+                Assert.Contains("2-Theta 27.5:", message)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TBetaSetsTheKBetaWavelength()
+        Run(Sub()
+                Dim shipped = Main1.tBeta.Text
+                Main1.tBeta.Text = "1.5"
+                Assert.Equal(1.5F, draw_graph.lambda_beta)
+                Assert.Equal("(1.5)", Main1.wBeta.Text)
+                Main1.tBeta.Text = shipped
+            End Sub)
+    End Sub
+End Class
