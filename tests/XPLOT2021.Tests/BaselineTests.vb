@@ -13,6 +13,10 @@ Public Class BaselineTests
                 Dim level = 5 * draw_graph.Ydivision
                 SelectBackground(24.5, Main1.PictureBox1.Height - 5)
                 SelectBackground(25.5, 200)
+                ' The region's ends are the angles at the chosen pixels, within one pixel of the aim.
+                Dim left As Single = Field("PAL")(1), right As Single = Field("PAR")(1)
+                Assert.InRange(left, 24.5 - draw_graph.Xdivision, 24.5 + draw_graph.Xdivision)
+                Assert.InRange(right, 25.5 - draw_graph.Xdivision, 25.5 + draw_graph.Xdivision)
                 Answer(FileDialog(bal))
                 Main1.BaselineStrippingToolStripMenuItem.PerformClick()
                 Assert.Equal(1, Main1.TabControl1.SelectedIndex)
@@ -20,7 +24,7 @@ Public Class BaselineTests
                 Dim rows = File.ReadAllLines(bal).Select(Function(l) l.Split({" "c}, StringSplitOptions.RemoveEmptyEntries).Select(Function(v) CDbl(Val(v))).ToArray()).ToArray()
                 Assert.Equal(501, rows.Length)
                 For Each row In rows
-                    If row(0) > 24.5 And row(0) <= 25.5 Then
+                    If CSng(row(0)) > left And CSng(row(0)) <= right Then
                         Assert.InRange(row(2), Counts(row(0)) - level - 1, Counts(row(0)) - level + 3000 / 60)
                     Else
                         Assert.InRange(row(2), 0, 3000 / 40 - 1)
