@@ -84,4 +84,47 @@ Public Class MenuTests
                 Main1.tBeta.Text = shipped
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub MultipleGraphsLoadsAPaneAndSavesThePanel()
+        Run(Sub()
+                LogIn()
+                ' Mono's file dialog can hang on closing while it makes thumbnails of the .jpg
+                ' files it lists, so the dialogs list a folder that holds none.
+                Dim panes = Directory.CreateDirectory(Path.Combine(Folder, "panes")).FullName
+                Dim picture = Path.Combine(panes, "pane.jpeg")
+                Using made As New Bitmap(40, 20)
+                    made.Save(picture, Imaging.ImageFormat.Jpeg)
+                End Using
+                Main1.MultipleGraphsToolStripMenuItem.PerformClick()
+                Dim graphs = XPLOT_2021.My.MyProject.Forms.Form2
+                graphs.OpenFileDialog1.InitialDirectory = panes
+                Answer(FileDialog(picture))
+                Raise(graphs.PictureBox1, "OnDoubleClick", EventArgs.Empty)
+                Assert.NotNull(graphs.PictureBox1.Image)
+                Dim saved = Path.Combine(panes, "panes.jpeg")
+                Answer(FileDialog(saved, "Save"))
+                graphs.SaveToolStripMenuItem.PerformClick()
+                Using image = Drawing.Image.FromFile(saved)
+                    Assert.Equal(graphs.Panel1.Size, image.Size)
+                    Assert.Equal(Imaging.ImageFormat.Jpeg.Guid, image.RawFormat.Guid)
+                End Using
+                graphs.Exit_form2.PerformClick()
+                Assert.True(graphs.IsDisposed)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub HelpNamesTheImport()
+        Run(Sub()
+                LogIn()
+                Dim message As String = Nothing
+                Answer(Sub(d)
+                           message = MessageText(d)
+                           Press(d, "OK")
+                       End Sub)
+                Main1.HelpToolStripMenuItem.PerformClick()
+                Assert.Contains("File > Import Data File", message)
+            End Sub)
+    End Sub
 End Class
