@@ -108,6 +108,19 @@ Friend Module App
         Return box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)
     End Function
 
+    ''' <summary>Clicks, and returns the text of the message box that the click shows, answered with
+    ''' this button; the dialogs after it are answered by the actions given.</summary>
+    Friend Function Said(ByVal click As Action, ByVal button As String, ByVal ParamArray after() As Action(Of Form)) As String
+        Dim message As String = Nothing
+        Answer(Sub(d)
+                   message = MessageText(d)
+                   Press(d, button)
+               End Sub)
+        Answer(after)
+        click()
+        Return message
+    End Function
+
     ''' <summary>Answers an input box: types the text and presses OK, or presses Cancel for Nothing.</summary>
     Friend Function Typed(ByVal text As String) As Action(Of Form)
         Return Sub(d)

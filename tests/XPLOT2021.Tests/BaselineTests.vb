@@ -40,14 +40,8 @@ Public Class BaselineTests
         Run(Sub()
                 Imported()
                 SelectBackground(24.5, 349)
-                Dim message As String = Nothing
-                Answer(Sub(d)
-                           message = MessageText(d)
-                           Press(d, "OK")
-                       End Sub, Sub(d) Press(d, "Cancel"))
                 Main1.BaselineStrippingToolStripMenuItem.PerformClick()
-                Main1.bBaseline.PerformClick()
-                Assert.Equal("Error!!! Invalid input. Can not proceed.", message)
+                Assert.Equal("Error!!! Invalid input. Can not proceed.", Said(Sub() Main1.bBaseline.PerformClick(), "OK", Sub(d) Press(d, "Cancel")))
                 Assert.Equal(0, Field("BGSelect"))
             End Sub)
     End Sub

@@ -123,16 +123,9 @@ Public Class JobTests
     Public Sub ExitAsksAndNoKeepsTheProgramOpen()
         Run(Sub()
                 LogIn()
-                Dim message As String = Nothing
                 For Each item In {Main1.Exit_FileToolStripMenuItem, Main1.Exit_BarToolStripMenuItem}
-                    Answer(Sub(d)
-                               message = MessageText(d)
-                               Press(d, "No")
-                           End Sub)
-                    item.PerformClick()
-                    Assert.Equal("Are you sure you want to close XPLOT v8.21 Application?", message)
+                    Assert.Equal("Are you sure you want to close XPLOT v8.21 Application?", Said(Sub() item.PerformClick(), "No"))
                     Assert.False(Main1.IsDisposed)
-                    message = Nothing
                 Next
             End Sub)
     End Sub

@@ -63,12 +63,7 @@ Public Class MenuTests
                 PeakSearched()
                 Dim fwhm = CDbl(set_label_arry.LAdi(1).Text)
                 Dim size = 0.9 * draw_graph.lambda_alpha1 / (fwhm / draw_graph.Radian * Math.Cos(25 / 2 / draw_graph.Radian))
-                Dim message As String = Nothing
-                Answer(Sub(d)
-                           message = MessageText(d)
-                           Press(d, "OK")
-                       End Sub)
-                Main1.ParticleSizeToolStripMenuItem1.PerformClick()
+                Dim message = Said(Sub() Main1.ParticleSizeToolStripMenuItem1.PerformClick(), "OK")
                 Assert.StartsWith("2-Theta 25:  D = " & Math.Round(size, 1), message)
                 Assert.Contains("2-Theta 27.5:", message)
             End Sub)
@@ -118,13 +113,7 @@ Public Class MenuTests
     Public Sub HelpNamesTheImport()
         Run(Sub()
                 LogIn()
-                Dim message As String = Nothing
-                Answer(Sub(d)
-                           message = MessageText(d)
-                           Press(d, "OK")
-                       End Sub)
-                Main1.HelpToolStripMenuItem.PerformClick()
-                Assert.Contains("File > Import Data File", message)
+                Assert.Contains("File > Import Data File", Said(Sub() Main1.HelpToolStripMenuItem.PerformClick(), "OK"))
             End Sub)
     End Sub
 End Class
