@@ -829,8 +829,8 @@ Partial Class Form1
         'OpenFileDialog1
         '
         Me.OpenFileDialog1.FileName = "OpenFileDialog1"
-        Me.OpenFileDialog1.Filter = """Raw Data Files|*.dat|Smoothing Data Files|*.smo|BaseLine Data Files|*.bas|XML Fi" & _
-    "les|*.xml"""
+        Me.OpenFileDialog1.Filter = "Raw Data Files|*.dat|Smoothing Data Files|*.smo|BaseLine Data Files|*.bas|XML Fi" & _
+    "les|*.xml"
         '
         'lStepTime
         '

@@ -37,7 +37,7 @@ Partial Public Class Form1
         graph_printing.PageOrientation = My.Settings.pOrientation
         graph_printing.GraphDetails = My.Settings.gDetails
 
-        ' Any error from here on jumps to the end, so no later step runs.
+        ' Any error from here on jumps to the end, where it is shown, so no later step runs.
         On Error GoTo enndd
         draw_graph.PlottingTask = "Raw"
 
@@ -79,13 +79,18 @@ Partial Public Class Form1
         ' FileNameWE becomes the base name for the ".smo" and ".bal" files, so the smoothing and
         ' baseline steps depend on an import having run first.
         FileNameWE = str.read(kM)
+        str.Close()
         FileClose(1)
 
         PictureBox1.BackgroundImage = Nothing
         PictureBox2.BackgroundImage = Nothing
         File.Delete(chrs)
+        Exit Sub
 
 enndd:
+        ' An error is reported, so the old base name is not taken for this file's. A first
+        ' import that was cancelled has no file and nothing to report.
+        If draw_graph.FileName <> "" Then MsgBox(Err.Description, MsgBoxStyle.Critical, Title)
     End Sub
 
     Private Sub Smoothing_BarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SmoothingToolStripMenuItem.Click
@@ -158,7 +163,7 @@ enndd:
         Randomize()
         If fn.Exists Then
 
-        Else
+        ElseIf fn.Root.Exists Then
             fn.Create()
         End If
 

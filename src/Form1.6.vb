@@ -86,14 +86,14 @@ Partial Public Class Form1
             Next pN
             ' After the loop above, pN holds ity + 1 and pK holds ny * ity + 1, because a VB For
             ' loop leaves its variable one step past the end. The remainder scan is indexed from
-            ' these values.
+            ' these values, and its peak takes slot ity + 1, the last one read below.
             iNP = 1 + pK
             For pM = (1 + pK) To (itx + pK - 1)
                 If (ps_CPS(iNP) < ps_CPS(pM)) Then iNP = pM
             Next pM
-            itempNP(pN + 1) = ps_Angle(iNP)
-            uSpacing(pN + 1) = ps_Spacing(iNP)
-            inpCPS(pN + 1) = rawCPS(iNP)
+            itempNP(pN) = ps_Angle(iNP)
+            uSpacing(pN) = ps_Spacing(iNP)
+            inpCPS(pN) = rawCPS(iNP)
             uCPS(pN) = iNP
             'end of searching for peak search algorithm...
             n = 1 / StepSize
@@ -139,8 +139,8 @@ Partial Public Class Form1
                 ' Neighbouring peaks whose d-spacings differ by less than 0.1 merge into one,
                 ' keeping the higher counts; on equal counts the first is kept. Raising i skips
                 ' the partner, so merging is pairwise only: in a run of three close peaks, the
-                ' third is compared with the fourth.
-                If (Math.Abs(sg(i) - sg(i + 1)) < 0.1) Then
+                ' third is compared with the fourth. The last peak has no partner.
+                If (i < cbx AndAlso Math.Abs(sg(i) - sg(i + 1)) < 0.1) Then
                     If (ct(i) > ct(i + 1)) Then aPick = aPick
                     If (ct(i + 1) > ct(i)) Then aPick = aPick + 1
                     i = i + 1 ' fast forward...
@@ -158,8 +158,7 @@ Partial Public Class Form1
                 ct(i) = i1(i)
                 pW(i) = w1(i)
             Next i
-            ' pnPublic takes the count before merging, not aK.
-            pnPublic = cbx
+            pnPublic = aK
             n = 1
             Dim bsum As Integer = -8
             'Set every first position x..., where i, is changing
@@ -219,7 +218,9 @@ ErrorHandler:
         pSearchCounter = 1
         ' Ydivision is counts per pixel, so the NumericUpDown3 value maps to the full height.
         Ydivision = NumericUpDown3.Value / PictureBox1.Height
+        If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
         PictureBox1.Image = Nothing
+        RemoveHandler PictureBox1.Paint, AddressOf PictureBox1_Paint
         AddHandler PictureBox1.Paint, AddressOf PictureBox1_Paint
         px = PictureBox1.Width
         py = PictureBox1.Height
@@ -236,6 +237,7 @@ ErrorHandler:
             y2 = (rawCPS(jp + 1) / Ydivision)
             g.DrawLine(drawPen1, x1, PictureBox1.Height - y1, x2, PictureBox1.Height - y2)
         Next jp
+        g.Dispose()
         ' Setting Image only queues a repaint, so the paint handler runs after this method
         ' returns, by which time the ps_ arrays below are filled.
         PictureBox1.Image = bmp
@@ -250,11 +252,13 @@ ErrorHandler:
     Private Sub bpanel3OK_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles bpanel3OK.Click
         Dim px, py, jp As Integer
         Dim bmp As Bitmap, g As System.Drawing.Graphics
+        RemoveHandler PictureBox1.Paint, AddressOf PictureBox1_Paint
         AddHandler PictureBox1.Paint, AddressOf PictureBox1_Paint
         px = PictureBox1.Width
         py = PictureBox1.Height
         bmp = New Bitmap(px, py)
         g = System.Drawing.Graphics.FromImage(bmp)
+        If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
         PictureBox1.Image = Nothing
         For jp = 1 To LimitX
             If (LimitX = (jp + 1)) Then Exit For
@@ -264,6 +268,7 @@ ErrorHandler:
             y2 = (rawCPS(jp + 1) / Ydivision)
             g.DrawLine(drawPen1, x1, PictureBox1.Height - y1, x2, PictureBox1.Height - y2)
         Next jp
+        g.Dispose()
         PictureBox1.Image = bmp
     End Sub
 
@@ -462,6 +467,7 @@ EndHere:
     Private Sub ClearGraphsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearGraphsToolStripMenuItem.Click
         ' task_peak_search stays set, so the table is still refilled on the next paint.
         pSearchCounter = 0
+        RemoveHandler PictureBox1.Paint, AddressOf PictureBox1_Paint
         AddHandler PictureBox1.Paint, AddressOf PictureBox1_Paint
         PictureBox1.Image = Nothing
         PictureBox2.Image = Nothing
@@ -469,11 +475,13 @@ EndHere:
 
     Private Sub ShowPeakLabelsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowPeakLabelsToolStripMenuItem.Click
         pSearchCounter = 1
+        RemoveHandler PictureBox1.Paint, AddressOf PictureBox1_Paint
         AddHandler PictureBox1.Paint, AddressOf PictureBox1_Paint
     End Sub
 
     Private Sub HidePeakLabelsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HidePeakLabelsToolStripMenuItem.Click
         pSearchCounter = 0
+        RemoveHandler PictureBox1.Paint, AddressOf PictureBox1_Paint
         AddHandler PictureBox1.Paint, AddressOf PictureBox1_Paint
     End Sub
 
@@ -563,22 +571,22 @@ EndHere:
         wAlpha1.Text = "(" + tAlpha1.Text + ")"
         wAlpha2.Text = "(" + tAlpha2.Text + ")"
         wBeta.Text = "(" + tBeta.Text + ")"
-        ' Empty or non-numeric text makes CSng throw, for example while the box is being cleared.
-        lambda_alpha1 = CSng(tAlpha1.Text)
+        ' Empty or partial text, as while the box is being typed in, keeps the last wavelength.
+        If IsNumeric(tAlpha1.Text) Then lambda_alpha1 = CSng(tAlpha1.Text)
     End Sub
 
     Private Sub tAlpha2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tAlpha2.TextChanged
         wAlpha1.Text = "(" + tAlpha1.Text + ")"
         wAlpha2.Text = "(" + tAlpha2.Text + ")"
         wBeta.Text = "(" + tBeta.Text + ")"
-        lambda_alpha2 = CSng(tAlpha2.Text)
+        If IsNumeric(tAlpha2.Text) Then lambda_alpha2 = CSng(tAlpha2.Text)
     End Sub
 
     Private Sub tBeta_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tBeta.TextChanged
         wAlpha1.Text = "(" + tAlpha1.Text + ")"
         wAlpha2.Text = "(" + tAlpha2.Text + ")"
         wBeta.Text = "(" + tBeta.Text + ")"
-        lambda_beta = CSng(tBeta.Text)
+        If IsNumeric(tBeta.Text) Then lambda_beta = CSng(tBeta.Text)
     End Sub
 
 End Class

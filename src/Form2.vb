@@ -31,10 +31,12 @@ Public Class Form2
 
             ' Stretching fills the 660 by 324 pane, so the image's aspect ratio is not kept.
             PictureBox1.SizeMode = PictureBoxSizeMode.StretchImage
-            ' GDI+ keeps the file open for as long as this image is in use.
+            ' GDI+ keeps the file open for as long as this image is in use, so the pane's last
+            ' image is disposed when a new one takes its place.
             Dim img As Image = Image.FromFile(Fname1)
 
             PictureBox1.Refresh()
+            If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
             PictureBox1.Image = img
             Label1.Visible = False
 
@@ -57,6 +59,7 @@ Public Class Form2
             Dim img As Image = Image.FromFile(Fname2)
 
             PictureBox2.Refresh()
+            If PictureBox2.Image IsNot Nothing Then PictureBox2.Image.Dispose()
             PictureBox2.Image = img
             Label2.Visible = False
 
@@ -80,6 +83,7 @@ Public Class Form2
             Dim img As Image = Image.FromFile(Fname3)
 
             PictureBox3.Refresh()
+            If PictureBox3.Image IsNot Nothing Then PictureBox3.Image.Dispose()
             PictureBox3.Image = img
             Label3.Visible = False
 
@@ -102,6 +106,7 @@ Public Class Form2
             Dim img As Image = Image.FromFile(Fname4)
 
             PictureBox4.Refresh()
+            If PictureBox4.Image IsNot Nothing Then PictureBox4.Image.Dispose()
             PictureBox4.Image = img
             Label4.Visible = False
 
@@ -113,6 +118,7 @@ Public Class Form2
 
         Dim graph1 As Graphics
         graph1 = Me.CreateGraphics()
+        If memoryImage IsNot Nothing Then memoryImage.Dispose()
 
         ' The bitmap takes its resolution from the form's Graphics and its size from Panel1, 1325
         ' by 653 pixels.
@@ -135,6 +141,8 @@ Public Class Form2
         ' Each handle from GetHdc must be released before its Graphics is used or disposed again.
         graph1.ReleaseHdc(dc1)
         mg.ReleaseHdc(dc2)
+        mg.Dispose()
+        graph1.Dispose()
 
         'file save
         Dim saveform As New SaveFileDialog
@@ -147,7 +155,7 @@ Public Class Form2
         saveform.Title = "Save                Contoso Imaging"
 
         ' The Default file extension when saving a file
-        saveform.DefaultExt = ("JPeg Image|*.jpg|")
+        saveform.DefaultExt = "jpg"
 
         saveform.ShowDialog()
 
@@ -192,7 +200,7 @@ Public Class Form2
             Dim t, n
             t = DateAndTime.Timer
             n = t + 0.01
-            Do While DateAndTime.Timer < n
+            Do While DateAndTime.Timer < n And DateAndTime.Timer >= t
 
             Loop
             ' DoEvents lets the bar repaint during the busy wait.

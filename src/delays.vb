@@ -9,7 +9,7 @@ Module delays
 
     Public Sub delay_ms(ByVal milliseconds As Single)
         Dim t0 As Double = DateAndTime.Timer
-        Do While DateAndTime.Timer < t0 + milliseconds / 1000
+        Do While DateAndTime.Timer < t0 + milliseconds / 1000 And DateAndTime.Timer >= t0
             Application.DoEvents()
         Loop
     End Sub

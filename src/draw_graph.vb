@@ -133,8 +133,8 @@ line_error:
         FileOpen(1, FileName, OpenMode.Input)
         For i = 1 To LineCount
             On Error GoTo cps_read_error
-            ' LimitX is counted before the reads, so a failed read still adds one. Drawing and
-            ' export both stop at point LimitX - 1.
+            ' LimitX ends one past the last point read (set below for every type, as in
+            ' DrawForSmoBl). Drawing and export both stop at point LimitX - 1.
             LimitX = LimitX + 1
             ' FilterIndex is 1-based and follows the filter order above: 1 = .dat, 2 = .xml, 3 =
             ' .smo, 4 = .bal.
@@ -181,8 +181,10 @@ line_error:
         Next
 cps_read_error:
         ' Reached after the last line and after a read error alike, so file #1 is always closed
-        ' here.
+        ' here. The read error is then cleared, so that the errors below go to line_error.
         FileClose(1)
+        On Error GoTo -1
+        On Error GoTo line_error
         ' For XML the text loop read no fields. LimitX and the scan values are therefore rebuilt
         ' from the XML nodes.
         If _FilterIndex = 2 Then
@@ -215,6 +217,7 @@ cps_read_error:
             nS = hh
 
         End If
+        LimitX = nS + 1
         If _FilterIndex = 1 Then
             Form1.Label26.Text = "Angle" & Space(4) & "Counts"
         End If
@@ -309,6 +312,8 @@ line_error:
                 Exit Sub
             End If
         End With
+        ' Its records are angle, d-spacing and counts, so export writes the three columns.
+        _FilterIndex = 3
         ' The first two records fix StartAngle and StepSize before the full read. A file with
         ' fewer than two records raises to the caller, since no handler is set yet.
         Input(1, Angle(1))
@@ -339,6 +344,9 @@ line_error:
         Next
 cps_read_error:
         FileClose(1)
+        ' The read loop always ends on a read error; clearing it lets line_error below take the
+        ' drawing errors.
+        On Error GoTo -1
         Form1.Label26.Text = "Angle" & Space(3) & "d-Space" & Space(3) & "Counts"
         ReadAllData()
         Ymax = Form1.NumericUpDown3.Value
@@ -393,7 +401,8 @@ line_error:
         Dim volidate As Object
         ' Busy-waits about one second, then lets pending UI messages run before the dialog opens.
         volidate = DateAndTime.Timer + 1
-        Do While DateAndTime.Timer < volidate 'delay 1 second
+        ' Timer starts again from 0 at midnight, which also ends the wait.
+        Do While DateAndTime.Timer < volidate And DateAndTime.Timer >= volidate - 1 'delay 1 second
         Loop
         Application.DoEvents()
         With Form1.SaveFileDialog1
@@ -408,8 +417,8 @@ line_error:
                 Exit Sub
             End If
         End With
-        ' The layout follows the filter of the last file opened through DrawGraphRaw. DrawForSmoBl
-        ' does not change _FilterIndex.
+        ' The layout follows the filter of the last file opened, through DrawGraphRaw or
+        ' DrawForSmoBl.
         If _FilterIndex = 1 Or _FilterIndex = 2 Then
             For i = 1 To LimitX - 1
                 ' This rounds the loaded angles in place, so the plotted data changes too.

@@ -48,13 +48,15 @@ Module export_misc
         Dim BM_dc As IntPtr
         Dim mem_dc As IntPtr
         Dim t0 As Object
-        ' Timer counts seconds, so this spins about one second; DoEvents then handles pending
-        ' messages, so the crosshair removal can be repainted before the screen is copied.
+        ' Timer counts seconds, so this spins about one second (or until Timer starts again from 0
+        ' at midnight); DoEvents then handles pending messages, so the crosshair removal can be
+        ' repainted before the screen is copied.
         t0 = DateAndTime.Timer
-        Do While DateAndTime.Timer < t0 + 1
+        Do While DateAndTime.Timer < t0 + 1 And DateAndTime.Timer >= t0
         Loop
         Application.DoEvents()
         memoryGraphics = Form1.CreateGraphics()
+        If memoryImage IsNot Nothing Then memoryImage.Dispose()
 
         ' The bitmap matches the panel size and takes its resolution from the form's graphics.
         memoryImage = New Bitmap(Form1.Panel1.Width, Form1.Panel1.Height, memoryGraphics)
@@ -68,6 +70,8 @@ Module export_misc
         ' objects cannot be used while their handles are held.
         memoryGraphics.ReleaseHdc(BM_dc)
         g2.ReleaseHdc(mem_dc)
+        g2.Dispose()
+        memoryGraphics.Dispose()
 
         Dim SaveFileDialog2 As SaveFileDialog = New SaveFileDialog()
         SaveFileDialog2.Filter = "JPeg Image|*.jpg|Bitmap Image|*.bmp|Gif Image|*.gif"
@@ -106,7 +110,7 @@ Module export_misc
         Dim t0 As Object
         t0 = DateAndTime.Timer
 
-        Do While DateAndTime.Timer < t0 + 1
+        Do While DateAndTime.Timer < t0 + 1 And DateAndTime.Timer >= t0
         Loop
         Application.DoEvents()
 

@@ -74,9 +74,9 @@ Partial Module graph_printing
         ' DrawLine below.
         e.Graphics.DrawRectangle(Pens.Black, 141, 108, 550, 401)
 
-        ' From here on, any runtime error jumps to L0 and ends the handler. Examples are an index
-        ' past an array bound or non-numeric text in tb_psWidth or tb_psHeight. The page then
-        ' prints with only what was drawn before the error, and the details table is lost. The
+        ' From here on, any runtime error jumps to L0, which shows it and ends the handler.
+        ' Examples are an index past an array bound or non-numeric text in tb_psWidth or
+        ' tb_psHeight. The page then prints with only what was drawn before the error. The
         ' font-size conversion above runs before this line, so a bad size raises out of the
         ' handler instead.
         On Error GoTo L0
@@ -151,7 +151,9 @@ Partial Module graph_printing
                 set_label_arry.yrScale(xu + 1).Text = CStr(Math.Round(Range / 10 * (xu), 0))
             Next xu
 
-            For n1 As Integer = 1 To x22
+            ' The curve starts at the zoom start's own sample, x11, so nothing is drawn left of
+            ' the frame.
+            For n1 As Integer = x11 To x22
                 ' As in the full-scan loop, this keeps n1 + 1 below x22.
                 If x22 = n1 + 1 Then Exit For
                 x1 = (Angle(n1) / ETA_Scale) - (vSF1 / ETA_Scale)
@@ -221,7 +223,7 @@ Partial Module graph_printing
             ' ps_ScreeningSpacing * task_R1 + 1 and p1 = task_R1 + 1; for example, with 60 windows
             ' of 25 samples, a1 = 1501 and p1 = 61. The remainder scan below starts from these
             ' values. If task_R1 is 0, the window loop never runs, so p1 is 1 and a1 keeps its
-            ' initial 0.
+            ' initial 0. The remainder's candidate takes slot p1, the last one the filter reads.
             pd_ara7 = a1 + 1
 
             For a2 = 1 + a1 To task_R2 + a1 - 1
@@ -232,9 +234,9 @@ Partial Module graph_printing
 
             Next a2
 
-            pd_ara8(p1 + 1) = ps_Angle(pd_ara7)
-            pd_ara9(p1 + 1) = ps_Spacing(pd_ara7)
-            pd_ara6(p1 + 1) = rawCPS(pd_ara7)
+            pd_ara8(p1) = ps_Angle(pd_ara7)
+            pd_ara9(p1) = ps_Spacing(pd_ara7)
+            pd_ara6(p1) = rawCPS(pd_ara7)
             pd_ara1(p1) = pd_ara7
             ' Samples per degree; for example, StepSize 0.02 gives 50. It limits each half-height
             ' walk to one degree on either side of the peak.
@@ -296,8 +298,8 @@ Partial Module graph_printing
                 ' The test is signed. A pair is treated as one peak whenever the first spacing
                 ' exceeds the next by less than 0.1, and also whenever the next spacing is larger.
                 ' For example, 3.52 and 3.45 differ by 0.07, so they merge. The higher count wins,
-                ' and on equal counts the first peak is kept.
-                If sg(p1) - sg(p1 + 1) < 0.1 Then
+                ' and on equal counts the first peak is kept. The last peak has no partner.
+                If p1 < temp_int AndAlso sg(p1) - sg(p1 + 1) < 0.1 Then
                     If ct(p1) > ct(p1 + 1) Then
                         temp_int3 = temp_int3
                     End If
@@ -326,9 +328,8 @@ Partial Module graph_printing
                 pW(p1) = sra4(p1)
             Next
 
-            ' This is the count before neighbouring peaks were merged. The compacted list holds
-            ' only temp_int2 entries.
-            pnPublic = temp_int
+            ' This is the count after neighbouring peaks were merged.
+            pnPublic = temp_int2
 
             start = 120 + 14
             stopp = 54 + 14
@@ -1519,8 +1520,10 @@ Partial Module graph_printing
         ' This is the normal end of the page. L0 below is reached only through On Error.
         Exit Sub
 
-' Reached only through On Error. The page is printed with whatever was drawn before the error.
+' Reached only through On Error. The page is printed with whatever was drawn before the error,
+' and the error is shown.
 L0:
+        MsgBox(Err.Description, MsgBoxStyle.Critical, Form1.Text)
     End Sub
 
 

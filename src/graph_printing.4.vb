@@ -67,7 +67,7 @@ Partial Module graph_printing
             If ShowGrid Then
                 Dim d As Integer
                 'Vertical Lines
-                For d = 92 To 828 Step 92
+                For d = 91 To 819 Step 91
                     e.Graphics.DrawLine(Pens.LightSkyBlue, d + 91, 106, d + 91, 716)
                 Next
                 'Horizontal Lines
@@ -143,10 +143,10 @@ skipgraph:
                     set_label_arry.yrScale(j + 1).Text = Math.Round((yscalerange / 10 * j), 0)
                 Next
 
-                ' Like the automatic loop, this stops one point before stopScale, and indexes
-                ' from 1 whatever the chosen start angle is. Points below the chosen start get
-                ' a negative x and are drawn left of the plot edge at 91.
-                For k As Integer = 1 To stopScale
+                ' Like the automatic loop, this stops one point before stopScale. It starts at
+                ' the chosen start angle's own point, startyScale, so nothing is drawn left of
+                ' the plot edge at 91.
+                For k As Integer = startyScale To stopScale
                     If stopScale = k + 1 Then GoTo skipgraph2
                     x1 = Angle(k) / scanR2 - startScale / scanR2 : y1 = rawCPS(k) / scanR3
                     x2 = Angle(k + 1) / scanR2 - startScale / scanR2 : y2 = rawCPS(k + 1) / scanR3
@@ -158,7 +158,7 @@ skipgraph2:
             If task_peak_search Then
 
                 ' The local arrays hold indexes 0 to 1000. Candidates are stored up to slot
-                ' pmLoop + 2, so nS / ppWidth must stay below 999.
+                ' pmLoop + 1, so nS / ppWidth must stay below 1000.
                 Dim pkList(1000) As Integer
                 Dim pkNumber As Integer = 0
                 Dim pkAngle(1000), pkSpacing(1000) As Single
@@ -210,15 +210,15 @@ skipgraph2:
                 ' After a For loop the counter is one past its end value. Here kCount is
                 ' ppWidth * pmLoop + 1 and lCount is pmLoop + 1. If pmLoop is 0 the outer loop
                 ' never runs, kCount keeps its initial 0, and the search below starts at index
-                ' 1.
+                ' 1. The leftover candidate takes slot lCount, the last one the filter reads.
                 psStart = kCount + 1
                 For jCount = 1 + kCount To prStep + kCount - 1
                     If ps_CPS(psStart) < ps_CPS(jCount) Then psStart = jCount
                 Next
 
-                pkAngle(lCount + 1) = ps_Angle(psStart)
-                pkSpacing(lCount + 1) = ps_Spacing(psStart)
-                pkSpPublic(lCount + 1) = rawCPS(psStart)
+                pkAngle(lCount) = ps_Angle(psStart)
+                pkSpacing(lCount) = ps_Spacing(psStart)
+                pkSpPublic(lCount) = rawCPS(psStart)
                 pkList(lCount) = psStart
 
                 ' pwNumber is the number of points in one unit of angle, rounded to Integer. A
@@ -277,9 +277,8 @@ skipgraph2:
                     vn += 1
                     ' Two neighbours whose spacing values differ by less than 0.1 count as one
                     ' peak. The one with the higher CPS is kept. On equal CPS, k stays at i
-                    ' and the first is kept. On the last i this also reads slot pkNumber + 1,
-                    ' which holds whatever an earlier search left there.
-                    If pkSpNewPublic(i) - pkSpNewPublic(i + 1) < 0.1 Then
+                    ' and the first is kept. The last i has no partner.
+                    If i < pkNumber AndAlso pkSpNewPublic(i) - pkSpNewPublic(i + 1) < 0.1 Then
                         If pkCpsPublic(i) > pkCpsPublic(i + 1) Then k = k
                         If pkCpsPublic(i + 1) > pkCpsPublic(i) Then k = k + 1
                         ' VB lets the loop body change a For counter, so this skips the
@@ -297,8 +296,7 @@ skipgraph2:
 
 
                 ' Copies the merged rows back to the front of the public arrays. Slots above
-                ' vn keep older values. pnPublic below still receives pkNumber, the count
-                ' before merging.
+                ' vn keep older values. pnPublic below receives vn, the count after merging.
                 For vn2 As Integer = 1 To vn
                     pkAngleNew(vn2) = psNew(vn2)
                     pkSpNewPublic(vn2) = pqNew(vn2)
@@ -308,7 +306,7 @@ skipgraph2:
                 Next
 
 
-                pnPublic = pkNumber
+                pnPublic = vn
                 Dim pnY As Integer = 78
                 Dim pnX As Integer = 86
                 Dim pvBrush As Brush = Brushes.Black
@@ -409,7 +407,7 @@ skipgraph2:
             ''''''''''''''X axis Bottom Ends '''''''''''''''''''''
 
             ''''''''''''''''''''''''' X-Y Axis Title'''''''''''''''''''
-            Dim rectf20 As New RectangleF(5, 744, 1002, 20)
+            Dim rectf20 As New RectangleF(45, 744, 1002, 20)
             e.Graphics.DrawString(Form1.xyTitle_P1.Text, Form1.xyTitle_P1.Font, Brushes.Black, rectf20, stringFormat2)
             ''''''''''''''''''''''''' X-Y Axis Title End'''''''''''''
 
@@ -417,10 +415,9 @@ skipgraph2:
             e.Graphics.DrawString("www.labvendor.example", boldFont6, Brushes.Black, rectf40, stringFormat)
 
         End If
-        ' HasMorePages was already set to True on page one. So with "None" the job still
-        ' produces a second page, but that page has nothing drawn on it. On page one this exit
-        ' comes after all drawing, so it changes nothing there.
-        If GraphDetails = "None" Then Exit Sub
+        ' With "None" there is no data page, so the job ends after page one. On page one this
+        ' exit comes after all drawing.
+        If GraphDetails = "None" Then e.HasMorePages = False : Exit Sub
         If PageNumber = 2 Then
 
 

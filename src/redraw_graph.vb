@@ -15,6 +15,7 @@ Module redraw_graph
 
         Dim drawing As Graphics = Graphics.FromImage(drawArea)
 
+        If Form1.PictureBox1.Image IsNot Nothing Then Form1.PictureBox1.Image.Dispose()
         Form1.PictureBox1.Image = Nothing
 
         For i = 1 To draw_graph.LimitX
@@ -25,6 +26,7 @@ Module redraw_graph
             draw_graph.y2 = draw_graph.rawCPS(i + 1) / draw_graph.Ydivision
             drawing.DrawLine(draw_graph.drawPen1, draw_graph.x1, Form1.PictureBox1.Height - draw_graph.y1, draw_graph.x2, Form1.PictureBox1.Height - draw_graph.y2)
         Next
+        drawing.Dispose()
 
         Form1.PictureBox1.Image = drawArea
     End Sub
@@ -68,6 +70,7 @@ Module redraw_graph
             set_label_arry.ylScale(yScaleNumber + 1).Text = CStr(Math.Round((YmaxPublic / 10) * yScaleNumber, 0)) 'sets the text of the left scale label
             set_label_arry.yrScale(yScaleNumber + 1).Text = CStr(Math.Round((YmaxPublic / 10) * yScaleNumber, 0)) 'sets the text of the right scale label
         Next yScaleNumber
+        If Form1.PictureBox1.Image IsNot Nothing Then Form1.PictureBox1.Image.Dispose()
         Form1.PictureBox1.Image = Nothing
         ' Any error from here on jumps to P1000, so the picture box stays blank and the angle,
         ' step and time fields keep their old text.
@@ -104,6 +107,7 @@ Module redraw_graph
         Form1.tTotalSteps.Text = draw_graph.nS
         Form1.tDateTime.Text = DateTime.Now
 P1000:
+        drawing.Dispose()
     End Sub
 
 End Module

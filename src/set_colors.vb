@@ -98,6 +98,7 @@ Module set_colors
         ' ArgumentException.
         Dim bm As New Bitmap(CoWidth, CoHeight)
         Dim g As Graphics = Graphics.FromImage(bm)
+        If Form1.PictureBox2.Image IsNot Nothing Then Form1.PictureBox2.Image.Dispose()
         Form1.PictureBox2.Image = Nothing
         'draw the graph
         For XPoints = 1 To LimitX
@@ -116,6 +117,7 @@ Module set_colors
             ' counts should rise upward.
             g.DrawLine(drawPen1, x1Scale, Form1.PictureBox2.Height - y1Scale, x2Scale, Form1.PictureBox2.Height - y2Scale)
         Next
+        g.Dispose()
         ' The picture box gets the bitmap only after every segment is drawn, so the curve appears
         ' in one step.
         Form1.PictureBox2.Image = bm
@@ -215,6 +217,7 @@ Module set_colors
         CoHeight = Form1.PictureBox1.Height
         Dim bm As New Bitmap(CoWidth, CoHeight)
         Dim g As Graphics = Graphics.FromImage(bm)
+        If Form1.PictureBox1.Image IsNot Nothing Then Form1.PictureBox1.Image.Dispose()
         Form1.PictureBox1.Image = Nothing
         'draw the graph
         For XPoints = 1 To LimitX
@@ -231,28 +234,28 @@ Module set_colors
 
             g.DrawLine(drawPen1, x1, Form1.PictureBox1.Height - y1, x2, Form1.PictureBox1.Height - y2)
         Next
+        g.Dispose()
         Form1.PictureBox1.Image = bm
 
 
     End Sub
     Public Sub pb1()
         Form1.ColorDialog1.Color = Color.White
-        ' The dialog result is not checked, so Cancel keeps the preset white and the background
-        ' still turns white.
-        Form1.ColorDialog1.ShowDialog()
+        ' Cancel leaves the background as it was.
+        If Form1.ColorDialog1.ShowDialog() = DialogResult.Cancel Then Exit Sub
         Form1.PictureBox1.BackColor = Form1.ColorDialog1.Color
     End Sub
     Public Sub pb2()
         Form1.ColorDialog1.Color = Color.White
-        Form1.ColorDialog1.ShowDialog()
+        If Form1.ColorDialog1.ShowDialog() = DialogResult.Cancel Then Exit Sub
         Form1.PictureBox2.BackColor = Form1.ColorDialog1.Color
     End Sub
 
     Public Sub Panel_One_XYScales()
         Dim X As Integer
         Form1.ColorDialog1.Color = Color.White
-        ' Cancel keeps the preset white, which is then applied to the panel and all scale labels.
-        Form1.ColorDialog1.ShowDialog()
+        ' Cancel leaves the panel and the scale labels as they were.
+        If Form1.ColorDialog1.ShowDialog() = DialogResult.Cancel Then Exit Sub
         ' Only the panel, lTitle_P1 and the scale labels take the new background; xyTitle_P1 keeps
         ' its own.
         Form1.Panel1.BackColor = Form1.ColorDialog1.Color
@@ -268,7 +271,7 @@ Module set_colors
     Public Sub Panel_Two_XYScales()
         Dim X As Integer
         Form1.ColorDialog1.Color = Color.White
-        Form1.ColorDialog1.ShowDialog()
+        If Form1.ColorDialog1.ShowDialog() = DialogResult.Cancel Then Exit Sub
         ' Only the panel, lTitle_P2 and the scale labels take the new background; xyTitle_P2 keeps
         ' its own.
         Form1.Panel2.BackColor = Form1.ColorDialog1.Color
@@ -292,9 +295,8 @@ Module set_colors
         ' over.
         AnotherColorDialog.CustomColors = New Integer() {0}
 
-        ' A new ColorDialog starts at black and the result is not checked, so Cancel turns all
-        ' these labels black.
-        AnotherColorDialog.ShowDialog()
+        ' Cancel leaves these labels as they were.
+        If AnotherColorDialog.ShowDialog() = DialogResult.Cancel Then Exit Sub
 
         For X = 1 To 11
             xtScale(X).ForeColor = AnotherColorDialog.Color
@@ -315,7 +317,7 @@ Module set_colors
         AnotherColorDialog.ShowHelp = False
         AnotherColorDialog.CustomColors = New Integer() {0}
 
-        AnotherColorDialog.ShowDialog()
+        If AnotherColorDialog.ShowDialog() = DialogResult.Cancel Then Exit Sub
 
 
         For X = 1 To 11
@@ -341,9 +343,8 @@ Module set_colors
         ' each time and earlier custom picks are not kept.
         AnotherColorDialog.CustomColors = New Integer() {16443110}
 
-        ' Cancel leaves the fresh dialog at black, which is then applied to every grid label
-        ' below.
-        AnotherColorDialog.ShowDialog()
+        ' Cancel leaves every grid label below as it was.
+        If AnotherColorDialog.ShowDialog() = DialogResult.Cancel Then Exit Sub
 
 
         Form1.glx2.BackColor = AnotherColorDialog.Color
@@ -368,7 +369,7 @@ Module set_colors
         AnotherColorDialog.ShowHelp = False
         AnotherColorDialog.CustomColors = New Integer() {16443110}
 
-        AnotherColorDialog.ShowDialog()
+        If AnotherColorDialog.ShowDialog() = DialogResult.Cancel Then Exit Sub
 
         ' glH1, glH11, glY1 and glY11 stay DarkGray whatever colour is picked, matching
         ' Reset_Panel_One.
@@ -412,8 +413,8 @@ Module set_colors
         Dim XPoints As Integer
 
         Form1.ColorDialog1.Color = Color.Black
-        ' Cancel keeps the preset black, so the curve is then redrawn in black.
-        Form1.ColorDialog1.ShowDialog()
+        ' Cancel leaves the curve in its colour.
+        If Form1.ColorDialog1.ShowDialog() = DialogResult.Cancel Then Exit Sub
         drawPen1.Color = Form1.ColorDialog1.Color
 
         'reste graph
@@ -429,6 +430,7 @@ Module set_colors
         CoHeight = Form1.PictureBox1.Height
         Dim bm As New Bitmap(CoWidth, CoHeight)
         Dim g As Graphics = Graphics.FromImage(bm)
+        If Form1.PictureBox1.Image IsNot Nothing Then Form1.PictureBox1.Image.Dispose()
         Form1.PictureBox1.Image = Nothing
         'draw the graph
         For XPoints = 1 To LimitX
@@ -441,6 +443,7 @@ Module set_colors
 
             g.DrawLine(drawPen1, x1, Form1.PictureBox1.Height - y1, x2, Form1.PictureBox1.Height - y2)
         Next
+        g.Dispose()
         Form1.PictureBox1.Image = bm
     End Sub
 
@@ -460,13 +463,14 @@ Module set_colors
         Height_Factor_Scale = Ymax / Form1.PictureBox2.Height
         'define the color
         Form1.ColorDialog1.Color = Color.Black
-        Form1.ColorDialog1.ShowDialog()
+        If Form1.ColorDialog1.ShowDialog() = DialogResult.Cancel Then Exit Sub
         drawPen1.Color = Form1.ColorDialog1.Color
         'create the bitmap
         Dim CoWidth = Form1.PictureBox2.Width
         Dim CoHeight = Form1.PictureBox2.Height
         Dim bm As New Bitmap(CoWidth, CoHeight)
         Dim g As Graphics = Graphics.FromImage(bm)
+        If Form1.PictureBox2.Image IsNot Nothing Then Form1.PictureBox2.Image.Dispose()
         Form1.PictureBox2.Image = Nothing
         'draw the graph
         For XPoints = 1 To LimitX
@@ -480,6 +484,7 @@ Module set_colors
 
             g.DrawLine(drawPen1, x1Scale, Form1.PictureBox2.Height - y1Scale, x2Scale, Form1.PictureBox2.Height - y2Scale)
         Next
+        g.Dispose()
         Form1.PictureBox2.Image = bm
     End Sub
 

@@ -1,5 +1,6 @@
 ' Stand-in for the Windows Scripting Runtime's FileSystemObject, which is COM and not here:
-' only the members the program calls (OpenTextFile for reading, and the stream's Read).
+' only the members the program calls (OpenTextFile for reading, and the stream's Read and
+' Close).
 ' CreateObject("Scripting.FileSystemObject") finds it by its ProgId.
 Namespace Global.Scripting
 
@@ -26,6 +27,10 @@ Namespace Global.Scripting
             Read = text.Substring(position, Math.Min(Characters, text.Length - position))
             position += Read.Length
         End Function
+
+        ''' <summary>Closes the stream; the text was read whole at open, so no file is held.</summary>
+        Public Sub Close()
+        End Sub
     End Class
 
 End Namespace

@@ -30,6 +30,10 @@ Public Class ImportTests
                 Assert.Equal(340, draw_graph.rawCPS(2))
                 Assert.Equal("XML Data Format", Main1.Label26.Text)
                 Assert.Equal("3", Main1.tTotalSteps.Text)
+                ' An intensity without its counts is reported.
+                File.WriteAllText(fileName, "<file><intensity X=""30.1"" Y=""2.96"" T=""1""/></file>")
+                Answer(FileDialog(fileName))
+                Assert.Equal("Invalid filename or data entry", Said(Sub() Main1.ImportDataToolStripMenuItem.PerformClick(), "OK"))
             End Sub)
     End Sub
 
@@ -44,6 +48,14 @@ Public Class ImportTests
                 Assert.Equal(0.0F, draw_graph.Angle(1))
                 Assert.Equal(0, draw_graph.rawCPS(251))
                 Assert.Equal("0", Main1.tTotalSteps.Text)
+                ' Without the settings file the import stops and says why.
+                Dim settings = Path.Combine(Folder, "C:", "XRD", "def_Settings.dat")
+                File.Move(settings, settings & ".away")
+                Try
+                    Assert.Contains("def_Settings.dat", Said(Sub() Main1.ImportDataToolStripMenuItem.PerformClick(), "OK"))
+                Finally
+                    File.Move(settings & ".away", settings)
+                End Try
             End Sub)
     End Sub
 End Class

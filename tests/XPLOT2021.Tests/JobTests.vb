@@ -36,6 +36,15 @@ Public Class JobTests
                 Main1.PictureBox1.Image = Nothing
                 Main1.bpanel3OK.PerformClick()
                 Assert.NotNull(Main1.PictureBox1.Image)
+                ' However often it is clicked, each paint runs the search once.
+                Dim key = GetType(Control).GetField("PaintEvent", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
+                Dim events As ComponentModel.EventHandlerList = GetType(ComponentModel.Component).GetProperty("Events", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Main1.PictureBox1)
+                Assert.Single(events(key).GetInvocationList().Where(Function(d) d.Method.Name = "PictureBox1_Paint"))
+                ' A peak among the samples left over after the last full bin is found too.
+                Main1.tb_psWidth.Text = "30"
+                PeakSearched()
+                Main1.tb_psWidth.Text = "5"
+                Assert.Equal({"25", "27.5", ""}, {set_label_arry.LAda(1).Text, set_label_arry.LAda(2).Text, set_label_arry.LAda(3).Text})
             End Sub)
     End Sub
 
@@ -87,6 +96,10 @@ Public Class JobTests
                 Assert.Equal("(0.63229)", Main1.wBeta.Text)
                 Main1.ComboBox5.SelectedItem = "Cu"
                 Assert.Equal(1.5406F, draw_graph.lambda_alpha1)
+                ' A box cleared to type a new value keeps the last wavelength meanwhile.
+                Main1.tAlpha1.Text = ""
+                Assert.Equal(1.5406F, draw_graph.lambda_alpha1)
+                Main1.tAlpha1.Text = "1.5406"
             End Sub)
     End Sub
 
@@ -98,7 +111,7 @@ Public Class JobTests
                 Main1.PictureBox1.BackColor = Color.Red
                 Answer(Sub(d) Press(d, "Cancel"))
                 Main1.ccBackgroundL.PerformClick()
-                Assert.Equal(Color.White.ToArgb(), Main1.PictureBox1.BackColor.ToArgb())
+                Assert.Equal(Color.Red.ToArgb(), Main1.PictureBox1.BackColor.ToArgb())
                 Main1.glH2.BackColor = Color.Red
                 Main1.ccResetL.PerformClick()
                 Assert.Equal(Color.Lavender, Main1.glH2.BackColor)

@@ -8,11 +8,29 @@ Public Class MenuTests
                 Answer(FileDialog(exported, "Save"))
                 Main1.ExportASCIIDataToolStripMenuItem.PerformClick()
                 Dim rows = File.ReadAllLines(exported)
-                Assert.Equal(500, rows.Length)
+                Assert.Equal(501, rows.Length)
                 Assert.Equal({20.0, 50}, rows(0).Split({" "c}, StringSplitOptions.RemoveEmptyEntries).Select(Function(v) Val(v)))
                 Import(exported)
-                Assert.Equal(500, draw_graph.nS)
+                Assert.Equal(501, draw_graph.nS)
                 Assert.Equal(Counts(25), draw_graph.rawCPS(251))
+                ' A smoothed scan, read back through the smoothing, keeps its d-spacing column.
+                Main1.SmoothingToolStripMenuItem.PerformClick()
+                Main1.smoFactor.Text = "1"
+                Dim smoothed = Path.Combine(Folder, "smoothed.dat")
+                Answer(FileDialog(Path.ChangeExtension(exported, "smo")), FileDialog(smoothed, "Save"))
+                Main1.bSmoothing.PerformClick()
+                Main1.ExportASCIIDataToolStripMenuItem.PerformClick()
+                Dim last = File.ReadAllLines(smoothed)(500).Split({" "c}, StringSplitOptions.RemoveEmptyEntries).Select(Function(v) Val(v)).ToArray()
+                Assert.Equal(3, last.Length)
+                Assert.Equal(draw_graph.dSpacing(501), last(1), 4)
+                ' So does the last point of an XML scan.
+                Dim xml = Path.Combine(Folder, "two.xml")
+                File.WriteAllText(xml, "<file><intensity X=""30.1"" Y=""2.96"" T=""1"" cps=""120""/><intensity X=""30.12"" Y=""2.95"" T=""1"" cps=""340""/></file>")
+                Import(xml, 2)
+                Dim points = Path.Combine(Folder, "points.dat")
+                Answer(FileDialog(points, "Save"))
+                Main1.ExportASCIIDataToolStripMenuItem.PerformClick()
+                Assert.Equal(2, File.ReadAllLines(points).Length)
             End Sub)
     End Sub
 
@@ -104,6 +122,10 @@ Public Class MenuTests
                     Assert.Equal(graphs.Panel1.Size, image.Size)
                     Assert.Equal(Imaging.ImageFormat.Jpeg.Guid, image.RawFormat.Guid)
                 End Using
+                ' A name typed without an extension is saved as a JPEG file.
+                Answer(FileDialog(Path.Combine(panes, "bare"), "Save"))
+                graphs.SaveToolStripMenuItem.PerformClick()
+                Assert.True(File.Exists(Path.Combine(panes, "bare.jpg")))
                 graphs.Exit_form2.PerformClick()
                 Assert.True(graphs.IsDisposed)
             End Sub)

@@ -32,7 +32,7 @@ Public Class PrintTests
     End Sub
 
     <Fact>
-    Public Sub GraphInLandscapePrintsTheGraphAndTheDataPage()
+    Public Sub GraphInLandscapePrintsTheGraphPageAlone()
         Run(Sub()
                 Imported()
                 Main1.PeakSearch_BarToolStripMenuItem.PerformClick()
@@ -47,11 +47,54 @@ Public Class PrintTests
                 Dim pages = PreviewPages(Main1.PrintGraph_FileToolStripMenuItem)
                 Assert.Equal("None", graph_printing.GraphDetails)
                 Assert.Same(graph_printing.pd2, CType(graph_printing.ppd.Document, PrintDocument))
-                Assert.Equal(2, pages.Length)
+                Assert.Single(pages)
                 Assert.True(graph_printing.pd2.DefaultPageSettings.Landscape)
                 Assert.Equal(25.0F, graph_printing.pkAngleNew(1))
                 Assert.Equal("27.5", set_label_arry.LAda(2).Text)
                 Main1.PortraitToolStripMenuItem.PerformClick()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ASearchAfterOneWithMorePeaksKeepsItsOwnLastPeak()
+        Run(Sub()
+                LogIn()
+                Import(WriteDat("three.dat", Function(a) 50 + {21, 23, 25}.Sum(Function(p) CInt(Int(1000 * Math.Exp(-((a - p) / 0.1) ^ 2))))))
+                Main1.PeakSearch_BarToolStripMenuItem.PerformClick()
+                PeakSearched()
+                Main1.PortraitToolStripMenuItem.PerformClick()
+                PreviewPages(Main1.PrintGraph_FileToolStripMenuItem)
+                Main1.LandscapeToolStripMenuItem.PerformClick()
+                PreviewPages(Main1.PrintGraph_FileToolStripMenuItem)
+                Assert.Equal(23.0F, graph_printing.pkAngleNew(2))
+                Imported()
+                Main1.PeakSearch_BarToolStripMenuItem.PerformClick()
+                PeakSearched()
+                PreviewPages(Main1.PrintGraph_FileToolStripMenuItem)
+                Assert.Equal({25.0F, 27.5F}, {graph_printing.pkAngleNew(1), graph_printing.pkAngleNew(2)})
+                Main1.PortraitToolStripMenuItem.PerformClick()
+                PreviewPages(Main1.PrintGraph_FileToolStripMenuItem)
+                Assert.Equal({"25", "27.5", ""}, {set_label_arry.LAda(1).Text, set_label_arry.LAda(2).Text, set_label_arry.LAda(3).Text})
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AZoomedGraphIsDrawnInsideTheFrameOnly()
+        Run(Sub()
+                Imported()
+                Raise(Main1.CheckBox2, "OnClick", EventArgs.Empty)
+                Main1.NumericUpDown1.Value = 25
+                Main1.NumericUpDown2.Value = 30
+                Main1.NumericUpDown3.Value = 3000
+                ' Left of the frame, at the height of the 50 counts before 25 degrees, the page is blank.
+                Main1.PortraitToolStripMenuItem.PerformClick()
+                Dim portrait As Bitmap = PreviewPages(Main1.PrintGraph_FileToolStripMenuItem)(0).Image
+                Assert.All(Enumerable.Range(5, 85), Sub(x) Assert.All(Enumerable.Range(495, 14), Sub(y) Assert.Equal(Color.White.ToArgb(), portrait.GetPixel(x, y).ToArgb())))
+                Main1.LandscapeToolStripMenuItem.PerformClick()
+                Dim landscape As Bitmap = PreviewPages(Main1.PrintGraph_FileToolStripMenuItem)(0).Image
+                Assert.All(Enumerable.Range(5, 35), Sub(x) Assert.All(Enumerable.Range(699, 14), Sub(y) Assert.Equal(Color.White.ToArgb(), landscape.GetPixel(x, y).ToArgb())))
+                Main1.PortraitToolStripMenuItem.PerformClick()
+                Raise(Main1.CheckBox1, "OnClick", EventArgs.Empty)
             End Sub)
     End Sub
 End Class

@@ -4,8 +4,9 @@ Friend Module Scan
         Return 50 + CInt(Int(1000 * Math.Exp(-((angle - 25) / 0.1) ^ 2))) + CInt(Int(600 * Math.Exp(-((angle - 27.5) / 0.1) ^ 2)))
     End Function
 
-    Friend Function WriteDat(ByVal name As String) As String
-        Dim lines = Enumerable.Range(0, 501).Select(Function(i) (20 + i * 0.02).ToString("0.00", Globalization.CultureInfo.InvariantCulture) & ", " & Counts(20 + i * 0.02))
+    Friend Function WriteDat(ByVal name As String, Optional ByVal peaks As Func(Of Double, Integer) = Nothing) As String
+        If peaks Is Nothing Then peaks = AddressOf Counts
+        Dim lines = Enumerable.Range(0, 501).Select(Function(i) (20 + i * 0.02).ToString("0.00", Globalization.CultureInfo.InvariantCulture) & ", " & peaks(20 + i * 0.02))
         Dim fileName = Path.Combine(Folder, name)
         File.WriteAllLines(fileName, lines)
         Return fileName
