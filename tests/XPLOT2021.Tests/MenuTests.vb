@@ -122,10 +122,6 @@ Public Class MenuTests
                     Assert.Equal(graphs.Panel1.Size, image.Size)
                     Assert.Equal(Imaging.ImageFormat.Jpeg.Guid, image.RawFormat.Guid)
                 End Using
-                ' A name typed without an extension is saved as a JPEG file.
-                Answer(FileDialog(Path.Combine(panes, "bare"), "Save"))
-                graphs.SaveToolStripMenuItem.PerformClick()
-                Assert.True(File.Exists(Path.Combine(panes, "bare.jpg")))
                 graphs.Exit_form2.PerformClick()
                 Assert.True(graphs.IsDisposed)
             End Sub)

@@ -16,6 +16,11 @@ Public Class PrintTests
         Return preview.GetPreviewPageInfo()
     End Function
 
+    ''' <summary>How many pixels of the page in this area are not white.</summary>
+    Private Function Inked(ByVal page As Bitmap, ByVal area As Rectangle) As Integer
+        Return Enumerable.Range(area.Left, area.Width).Sum(Function(x) Enumerable.Range(area.Top, area.Height).Count(Function(y) page.GetPixel(x, y).ToArgb() <> Color.White.ToArgb()))
+    End Function
+
     <Fact>
     Public Sub GraphWithDataInPortraitPrintsOnePageWithThePeakTable()
         Run(Sub()
@@ -89,10 +94,10 @@ Public Class PrintTests
                 ' Left of the frame, at the height of the 50 counts before 25 degrees, the page is blank.
                 Main1.PortraitToolStripMenuItem.PerformClick()
                 Dim portrait As Bitmap = PreviewPages(Main1.PrintGraph_FileToolStripMenuItem)(0).Image
-                Assert.All(Enumerable.Range(5, 85), Sub(x) Assert.All(Enumerable.Range(495, 14), Sub(y) Assert.Equal(Color.White.ToArgb(), portrait.GetPixel(x, y).ToArgb())))
+                Assert.Equal(0, Inked(portrait, New Rectangle(5, 495, 85, 14)))
                 Main1.LandscapeToolStripMenuItem.PerformClick()
                 Dim landscape As Bitmap = PreviewPages(Main1.PrintGraph_FileToolStripMenuItem)(0).Image
-                Assert.All(Enumerable.Range(5, 35), Sub(x) Assert.All(Enumerable.Range(699, 14), Sub(y) Assert.Equal(Color.White.ToArgb(), landscape.GetPixel(x, y).ToArgb())))
+                Assert.Equal(0, Inked(landscape, New Rectangle(5, 699, 35, 14)))
                 Main1.PortraitToolStripMenuItem.PerformClick()
                 Raise(Main1.CheckBox1, "OnClick", EventArgs.Empty)
             End Sub)
