@@ -88,8 +88,8 @@ Partial Public Class Form1
         Exit Sub
 
 enndd:
-        ' An error is reported, so the old base name is not taken for this file's. A first
-        ' import that was cancelled has no file and nothing to report.
+        ' The error is shown, so it is known that FileNameWE still names the last file taken in.
+        ' A first import that was cancelled has no file and nothing to report.
         If draw_graph.FileName <> "" Then MsgBox(Err.Description, MsgBoxStyle.Critical, Title)
     End Sub
 
