@@ -22,7 +22,6 @@ Public Class JobTests
     Public Sub PeakSearchFillsTheTableAndLabelsShowAndHide()
         Run(Sub()
                 Imported()
-                Main1.PeakSearch_BarToolStripMenuItem.PerformClick()
                 PeakSearched()
                 Assert.Equal({"25", "27.5", ""}, {set_label_arry.LAda(1).Text, set_label_arry.LAda(2).Text, set_label_arry.LAda(3).Text})
                 Assert.Equal(Math.Round(draw_graph.lambda_alpha1 / 2 / Math.Sin(12.5 / draw_graph.Radian), 3).ToString(), set_label_arry.LAds(1).Text)
@@ -52,7 +51,6 @@ Public Class JobTests
     Public Sub SavePeakSearchDataWritesTheReport()
         Run(Sub()
                 Imported()
-                Main1.PeakSearch_BarToolStripMenuItem.PerformClick()
                 PeakSearched()
                 Main1.tSample.Text = "Quartz"
                 Dim report = Path.Combine(Folder, "report.txt")

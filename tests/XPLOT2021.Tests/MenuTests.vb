@@ -77,7 +77,6 @@ Public Class MenuTests
     Public Sub ParticleSizeGivesTheScherrerSizeOfEachPeak()
         Run(Sub()
                 Imported()
-                Main1.PeakSearch_BarToolStripMenuItem.PerformClick()
                 PeakSearched()
                 Dim fwhm = CDbl(set_label_arry.LAdi(1).Text)
                 Dim size = 0.9 * draw_graph.lambda_alpha1 / (fwhm / draw_graph.Radian * Math.Cos(25 / 2 / draw_graph.Radian))

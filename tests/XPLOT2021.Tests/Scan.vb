@@ -29,6 +29,7 @@ Friend Module Scan
 
     ''' <summary>Peak Search tab, Search; the table fills in the paint.</summary>
     Friend Sub PeakSearched()
+        Main1.PeakSearch_BarToolStripMenuItem.PerformClick()
         Main1.PeakSearch.PerformClick()
         Main1.PictureBox1.Refresh()
     End Sub
