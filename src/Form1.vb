@@ -1,6 +1,8 @@
-Imports System.Math
+Option Explicit On
+Imports System.Math 'Tangent function located in this class
 Imports System.Drawing.Drawing2D
 Imports System.Drawing.Printing
+Imports System.Drawing.Imaging
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class Form1
