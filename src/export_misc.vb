@@ -1,29 +1,6 @@
 Option Explicit On
 
-Imports System
 Imports System.IO
-
-Imports System.Drawing
-Imports System.Drawing.Drawing2D
-Imports System.Drawing.Color
-Imports System.Drawing.Image
-Imports System.Drawing.Point
-Imports System.Drawing.Container
-Imports System.Drawing.Graphics
-Imports System.Drawing.Bitmap
-Imports System.Drawing.Imaging
-Imports System.Drawing.ImageFormat
-Imports System.Runtime
-Imports System.Windows
-Imports System.Windows.Forms
-Imports System.IO.Path
-Imports System.IO.StringReader
-Imports System.IO.StringWriter
-Imports System.Text.StringBuilder
-Imports System.Reflection
-Imports System.Reflection.MemberInfo
-Imports System.String
-Imports System.Net.Sockets
 
 Module export_misc
 
@@ -47,7 +24,7 @@ Module export_misc
         Dim memoryGraphics As Graphics
         Dim BM_dc As IntPtr
         Dim mem_dc As IntPtr
-        Dim t0 As Object
+        Dim t0 As Double
         ' Timer counts seconds, so this spins about one second (or until Timer starts again from 0
         ' at midnight); DoEvents then handles pending messages, so the crosshair removal can be
         ' repainted before the screen is copied.
@@ -107,7 +84,7 @@ Module export_misc
     Public Sub ExportData()
 
         ' This is the same one-second pause and message pump as in the image export.
-        Dim t0 As Object
+        Dim t0 As Double
         t0 = DateAndTime.Timer
 
         Do While DateAndTime.Timer < t0 + 1 And DateAndTime.Timer >= t0
