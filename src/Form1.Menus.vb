@@ -38,7 +38,7 @@ Partial Public Class Form1
         graph_printing.GraphDetails = My.Settings.gDetails
 
         ' Any error from here on jumps to the end, where it is shown, so no later step runs.
-        On Error GoTo enndd
+        On Error GoTo import_error
         draw_graph.PlottingTask = "Raw"
 
         If CheckBox1.CheckState = CheckState.Checked Then
@@ -53,10 +53,10 @@ Partial Public Class Form1
             mouse_move_events.kAlpha1()
         End If
 
-        On Error GoTo enndd
+        On Error GoTo import_error
         Dim chrs As String = "trim_chrs.dat"
         Dim str As Object
-        Dim traingKetters As Object
+        Dim fileSystem As Object
 
         Const ForReading As Integer = 1
         Dim str1 As StreamWriter
@@ -66,19 +66,19 @@ Partial Public Class Form1
         str1 = New StreamWriter(chrs)
         str1.WriteLine(draw_graph.FileName)
         str1.Close()
-        Dim deElen As Integer
-        deElen = draw_graph.FileName.Length
-        Dim kM As Integer
-        ' A path shorter than four characters makes kM negative, and the resulting error ends the
-        ' import at enndd.
-        kM = (deElen.ToString) - 4
+        Dim pathLength As Integer
+        pathLength = draw_graph.FileName.Length
+        Dim baseNameLength As Integer
+        ' A path shorter than four characters makes baseNameLength negative, and the resulting
+        ' error ends the import at import_error.
+        baseNameLength = pathLength - 4
 
-        traingKetters = CreateObject("Scripting.FileSystemObject")
-        str = traingKetters.OpenTextFile(chrs, ForReading)
+        fileSystem = CreateObject("Scripting.FileSystemObject")
+        str = fileSystem.OpenTextFile(chrs, ForReading)
 
         ' FileNameWE becomes the base name for the ".smo" and ".bal" files, so the smoothing and
         ' baseline steps depend on an import having run first.
-        FileNameWE = str.read(kM)
+        FileNameWE = str.read(baseNameLength)
         str.Close()
         FileClose(1)
 
@@ -87,7 +87,7 @@ Partial Public Class Form1
         File.Delete(chrs)
         Exit Sub
 
-enndd:
+import_error:
         ' The error is shown, so it is known that FileNameWE still names the last file taken in.
         ' A first import that was cancelled has no file and nothing to report.
         If draw_graph.FileName <> "" Then MsgBox(Err.Description, MsgBoxStyle.Critical, Title)
@@ -100,32 +100,29 @@ enndd:
     Private Sub bSmoothing_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bSmoothing.Click
         FileType = "smo"
         Dim FileLoc As String
-        Dim SmoFactor2 As Integer
         Dim cps4Smoo As Single
-        Dim X, j, k, Beta, CountiCounti As Integer
+        Dim X, j, k, window, pointCount As Integer
         ' smoFactor must hold an integer. CType throws on text that is not a number.
-        SmoFactor2 = CType(smoFactor.Text, Integer)
+        window = CType(smoFactor.Text, Integer)
 
-        Beta = SmoFactor2
-
-        CountiCounti = XPLOT_2021.draw_graph.nS
+        pointCount = draw_graph.nS
 
         FileLoc = FileNameWE + ".smo"
         FileOpen(1, FileLoc, OpenMode.Output)
 
         'Write file for smoothing
 
-        For X = 1 To CountiCounti
-            ' Forward moving average: each row X gets the rounded mean of points X to X+Beta-1.
-            ' With Beta 3 and counts 10, 20, 30, row X gets 20.
-            If CountiCounti - X >= Beta Then
+        For X = 1 To pointCount
+            ' Forward moving average: each row X gets the rounded mean of points X to X+window-1.
+            ' With window 3 and counts 10, 20, 30, row X gets 20.
+            If pointCount - X >= window Then
                 cps4Smoo = 0
-                For j = X To Beta + X - 1
-                    cps4Smoo = cps4Smoo + XPLOT_2021.draw_graph.rawCPS(j)
+                For j = X To window + X - 1
+                    cps4Smoo = cps4Smoo + draw_graph.rawCPS(j)
                 Next j
-                cps4Smoo = Math.Round(cps4Smoo / Beta, 0)
+                cps4Smoo = Math.Round(cps4Smoo / window, 0)
                 ' Print adds no line break of its own, so vbCrLf ends each row.
-                Print(1, XPLOT_2021.draw_graph.Angle(X), XPLOT_2021.draw_graph.dSpacing(X), cps4Smoo, vbCrLf)
+                Print(1, draw_graph.Angle(X), draw_graph.dSpacing(X), cps4Smoo, vbCrLf)
 
             Else
                 Exit For
@@ -133,21 +130,21 @@ enndd:
 
         Next X
 
-        ' The loop exits at X = nS-Beta+1. The last Beta rows all share one average of points X to
+        ' The loop exits at X = nS-window+1. The last window rows all share one average of points X to
         ' nS, so the file still has nS rows.
         cps4Smoo = 0
-        For j = X To Beta + X - 1
-            cps4Smoo = cps4Smoo + XPLOT_2021.draw_graph.rawCPS(j)
+        For j = X To window + X - 1
+            cps4Smoo = cps4Smoo + draw_graph.rawCPS(j)
         Next j
-        cps4Smoo = Math.Round(cps4Smoo / Beta, 0)
+        cps4Smoo = Math.Round(cps4Smoo / window, 0)
 
-        For k = X To Beta + X - 1
-            Print(1, XPLOT_2021.draw_graph.Angle(k), XPLOT_2021.draw_graph.dSpacing(k), cps4Smoo, vbCrLf)
+        For k = X To window + X - 1
+            Print(1, draw_graph.Angle(k), draw_graph.dSpacing(k), cps4Smoo, vbCrLf)
         Next k
         FileClose(1)
 
-        XPLOT_2021.draw_graph.PlottingTask = "Smoothing"
-        XPLOT_2021.draw_graph.DrawForSmoBl()
+        draw_graph.PlottingTask = "Smoothing"
+        draw_graph.DrawForSmoBl()
     End Sub
 
     Private Sub bBaseline_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bBaseline.Click
@@ -180,8 +177,8 @@ enndd:
 
         ' Noise ceilings come from the plot maximum. With YmaxPublic 12000 and a level of 10,
         ' intPre is 300 and Intpst is 200. Int(intPre*Rnd()) lies in 0 to intPre-1.
-        intPre = (XPLOT_2021.draw_graph.YmaxPublic / (4 * bgCountsNo))
-        Intpst = (XPLOT_2021.draw_graph.YmaxPublic / (6 * bgCountsNo))
+        intPre = (draw_graph.YmaxPublic / (4 * bgCountsNo))
+        Intpst = (draw_graph.YmaxPublic / (6 * bgCountsNo))
         FileOpen(1, FileLoc, OpenMode.Output)
 
         ' DataLast is never reset, so each region resumes where the previous one stopped. Regions
@@ -190,48 +187,48 @@ enndd:
             ' A left marker without a right one stops processing. Rows already written stay in the
             ' file, and that partial file is still plotted.
             If PAL(bgSel) > 0 And PAR(bgSel) = 0 Then
-                GoTo kof
+                GoTo invalid_input
             End If
 
             '..load data
-            For DataLast = DataLast To XPLOT_2021.draw_graph.nS
-                If XPLOT_2021.draw_graph.Angle(DataLast) <= PAL(bgSel) Then
+            For DataLast = DataLast To draw_graph.nS
+                If draw_graph.Angle(DataLast) <= PAL(bgSel) Then
                     cpsPre = Math.Abs(Int(intPre * Rnd()))
-                    Print(1, XPLOT_2021.draw_graph.Angle(DataLast), XPLOT_2021.draw_graph.dSpacing(DataLast), cpsPre, vbCrLf)
-                    XPLOT_2021.draw_graph.ps_CPS(DataLast) = cpsPre
+                    Print(1, draw_graph.Angle(DataLast), draw_graph.dSpacing(DataLast), cpsPre, vbCrLf)
+                    draw_graph.ps_CPS(DataLast) = cpsPre
                 End If
 
                 '   ...store back ground (except the peaks)...
-                If XPLOT_2021.draw_graph.Angle(DataLast) > PAL(bgSel) And XPLOT_2021.draw_graph.Angle(DataLast) <= PAR(bgSel) Then
+                If draw_graph.Angle(DataLast) > PAL(bgSel) And draw_graph.Angle(DataLast) <= PAR(bgSel) Then
                     ' Inside a region, the raw count is kept, shifted by noise and by PIL for that
                     ' region, and made non-negative.
-                    cpsPst = Math.Abs(XPLOT_2021.draw_graph.rawCPS(DataLast) + Int((Intpst * Rnd()) - PIL(bgSel)))
-                    Print(1, XPLOT_2021.draw_graph.Angle(DataLast), XPLOT_2021.draw_graph.dSpacing(DataLast), cpsPst, vbCrLf)
-                    XPLOT_2021.draw_graph.ps_CPS(DataLast) = cpsPst
+                    cpsPst = Math.Abs(draw_graph.rawCPS(DataLast) + Int((Intpst * Rnd()) - PIL(bgSel)))
+                    Print(1, draw_graph.Angle(DataLast), draw_graph.dSpacing(DataLast), cpsPst, vbCrLf)
+                    draw_graph.ps_CPS(DataLast) = cpsPst
                 End If
 
                 ' The first point past PAR is not written here. The next region, or the tail loop,
                 ' starts from it.
-                If XPLOT_2021.draw_graph.Angle(DataLast) > PAR(bgSel) Then GoTo NextPeak
+                If draw_graph.Angle(DataLast) > PAR(bgSel) Then GoTo NextPeak
             Next DataLast
 NextPeak:
         Next bgSel
 
         ' Points after the last region get pure noise. If the inner loop ran to nS, DataLast is
         ' nS+1 and this loop is empty.
-        For k2 = DataLast To XPLOT_2021.draw_graph.nS
+        For k2 = DataLast To draw_graph.nS
             cpsPre = Math.Abs(Int(intPre * Rnd()))
-            Print(1, XPLOT_2021.draw_graph.Angle(k2), XPLOT_2021.draw_graph.dSpacing(k2), cpsPre, vbCrLf)
-            XPLOT_2021.draw_graph.ps_CPS(k2) = cpsPre
+            Print(1, draw_graph.Angle(k2), draw_graph.dSpacing(k2), cpsPre, vbCrLf)
+            draw_graph.ps_CPS(k2) = cpsPre
         Next k2
-        GoTo jl
+        GoTo close_file
 
-kof:
+invalid_input:
         Dim msg As String
         msg = "Error!!! Invalid input. Can not proceed."
         MsgBox(msg, , "CalroVan Pakistan")
 
-jl:
+close_file:
         FileClose(1)
         ' Reset so the next baseline starts with no regions selected.
         BGSelect = 0
@@ -303,10 +300,10 @@ jl:
 
         ' Indexes 1 to 72 must exist in each of the four label arrays.
         For cou As Integer = 1 To 72
-            XPLOT_2021.set_label_arry.LAda(cou).Font = New Font("Verdana", 8, FontStyle.Regular)
-            XPLOT_2021.set_label_arry.LAdc(cou).Font = New Font("Verdana", 8, FontStyle.Regular)
-            XPLOT_2021.set_label_arry.LAdi(cou).Font = New Font("Verdana", 8, FontStyle.Regular)
-            XPLOT_2021.set_label_arry.LAds(cou).Font = New Font("Verdana", 8, FontStyle.Regular)
+            set_label_arry.LAda(cou).Font = New Font("Verdana", 8, FontStyle.Regular)
+            set_label_arry.LAdc(cou).Font = New Font("Verdana", 8, FontStyle.Regular)
+            set_label_arry.LAdi(cou).Font = New Font("Verdana", 8, FontStyle.Regular)
+            set_label_arry.LAds(cou).Font = New Font("Verdana", 8, FontStyle.Regular)
         Next cou
 
     End Sub

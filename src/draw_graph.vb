@@ -25,11 +25,9 @@ Module draw_graph
     Sub DrawGraphCustom()
         Dim mStartAngle, StepOfPercentage, RealReferenceAngle, CustomXdivision, CustomYdivision As Single
         Dim StartTriggerStep As Integer
-        ' Rheight holds the width and RWidth the height. Bitmap takes the width first, so the
-        ' bitmap matches the picture box.
-        Dim Rheight As Integer = Form1.PictureBox1.Width
-        Dim RWidth As Integer = Form1.PictureBox1.Height
-        Dim objBitmap1 As New Bitmap(Rheight, RWidth)
+        Dim RWidth As Integer = Form1.PictureBox1.Width
+        Dim RHeight As Integer = Form1.PictureBox1.Height
+        Dim objBitmap1 As New Bitmap(RWidth, RHeight)
         Dim G1 As Graphics = Graphics.FromImage(objBitmap1)
 
         StepOfPercentage = Form1.NumericUpDown1.Value
@@ -76,9 +74,9 @@ line_error:
         Dim SourceFile, PathName, FN As String
         Dim RadianAngle As Double
 
-        Dim Rheight As Integer = Form1.PictureBox1.Width
-        Dim RWidth As Integer = Form1.PictureBox1.Height
-        Dim objBitmap1 As New Bitmap(Rheight, RWidth)
+        Dim RWidth As Integer = Form1.PictureBox1.Width
+        Dim RHeight As Integer = Form1.PictureBox1.Height
+        Dim objBitmap1 As New Bitmap(RWidth, RHeight)
         Dim G1 As Graphics = Graphics.FromImage(objBitmap1)
         Dim ww1 As Integer = Form1.PictureBox2.Width
         Dim wh1 As Integer = Form1.PictureBox2.Height
@@ -288,9 +286,9 @@ line_error:
 
     Sub DrawForSmoBl()
         Dim TotalCounts As Integer
-        Dim Rheight As Integer = Form1.PictureBox1.Width
-        Dim RWidth As Integer = Form1.PictureBox1.Height
-        Dim objBitmap1 As New Bitmap(Rheight, RWidth)
+        Dim RWidth As Integer = Form1.PictureBox1.Width
+        Dim RHeight As Integer = Form1.PictureBox1.Height
+        Dim objBitmap1 As New Bitmap(RWidth, RHeight)
         Dim G1 As Graphics = Graphics.FromImage(objBitmap1)
         pSearchCounter = 0
         With Form1.OpenFileDialog1
@@ -398,11 +396,11 @@ line_error:
 
     Sub ExportAsciiData()
         Dim i As Integer
-        Dim volidate As Object
+        Dim waitUntil As Double
         ' Busy-waits about one second, then lets pending UI messages run before the dialog opens.
-        volidate = DateAndTime.Timer + 1
+        waitUntil = DateAndTime.Timer + 1
         ' Timer starts again from 0 at midnight, which also ends the wait.
-        Do While DateAndTime.Timer < volidate And DateAndTime.Timer >= volidate - 1 'delay 1 second
+        Do While DateAndTime.Timer < waitUntil And DateAndTime.Timer >= waitUntil - 1 'delay 1 second
         Loop
         Application.DoEvents()
         With Form1.SaveFileDialog1

@@ -9,9 +9,9 @@ Module redraw_graph
     ''' </summary>
     Sub ReDrawPattern()
         Dim drawArea As Bitmap
-        Dim PicLength As Integer = Form1.PictureBox1.Width
-        Dim PicHight As Integer = Form1.PictureBox1.Height 'defines the constraint of picture box printing
-        drawArea = New Bitmap(PicLength, PicHight)
+        Dim PicWidth As Integer = Form1.PictureBox1.Width
+        Dim PicHeight As Integer = Form1.PictureBox1.Height 'defines the constraint of picture box printing
+        drawArea = New Bitmap(PicWidth, PicHeight)
 
         Dim drawing As Graphics = Graphics.FromImage(drawArea)
 
@@ -34,9 +34,9 @@ Module redraw_graph
 
     Sub Redraw_Raw()
         Dim drawArea As Bitmap
-        Dim PicLength As Integer = Form1.PictureBox1.Width
-        Dim PicHight As Integer = Form1.PictureBox1.Height 'defines the constraint of picture box printing
-        drawArea = New Bitmap(PicLength, PicHight)
+        Dim PicWidth As Integer = Form1.PictureBox1.Width
+        Dim PicHeight As Integer = Form1.PictureBox1.Height 'defines the constraint of picture box printing
+        drawArea = New Bitmap(PicWidth, PicHeight)
 
         Dim drawing As Graphics = Graphics.FromImage(drawArea)
 
