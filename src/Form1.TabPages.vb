@@ -9,22 +9,19 @@ Partial Public Class Form1
     ''' and ps_CPS and redraws the labels.
     ''' </summary>
     Private Sub PictureBox1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs)
-        Dim itx, ity As Integer
+        Dim leftoverSamples, fullWindows As Integer
         Dim Font_Sty As Integer
         If (task_peak_search = True) Then
-            Dim Peak_Label_Font_Size As Integer
-            Dim xLabel, IndexMaxPeak, IndexMaxSTG, Centeroidz As Integer
-            ' These arrays hold one entry per bin; indices run up to 1000.
-            Dim pIndexArray(1000) As Integer
-            Dim i, j, k, n, pK, pN, pM, ix, nPeaks As Integer
-            Dim cbx, itemp, iNP, nx, ny As Integer
+            Dim peakSample, edgeSample, halfHeight As Integer
+            Dim i, n, pK, pN, pM, ix As Integer
+            Dim peakCount, itemp, maxIndex, nx, ny As Integer
             Dim Peak_Label_Color As Brush
-            cbx = 0
-            Dim itempNP(1000) As Single
-            Dim inpCPS(1000) As Integer
-            Dim uAngle(1000) As Single
-            Dim uSpacing(1000) As Single
-            Dim uCPS(1000) As Integer
+            peakCount = 0
+            ' These arrays hold one entry per bin; indices run up to 1000.
+            Dim peakAngle(1000) As Single
+            Dim peakCPS(1000) As Integer
+            Dim peakSpacing(1000) As Single
+            Dim peakIndex(1000) As Integer
             ' Black is kept when ComboBox4 names none of the listed colours.
             Peak_Label_Color = New SolidBrush(Color.Black)
             If (ComboBox4.Text = "Beige") Then Peak_Label_Color = New SolidBrush(Color.Beige)
@@ -50,119 +47,119 @@ Partial Public Class Form1
             If (ComboBox4.Text = "Yellow") Then Peak_Label_Color = New SolidBrush(Color.Yellow)
             If (ComboBox4.Text = "YellowGreen") Then Peak_Label_Color = New SolidBrush(Color.YellowGreen)
             If (ComboBox4.Text = "White") Then Peak_Label_Color = New SolidBrush(Color.White)
-            Dim axx As New StringFormat()
+            Dim verticalFormat As New StringFormat()
             'get the font of our text.
             If (ComboBox3.Text = "Regular") Then Font_Sty = 0
             If (ComboBox3.Text = "Italic") Then Font_Sty = 2
             If (ComboBox3.Text = "Bold") Then Font_Sty = 1
             Dim f As New Font(ComboBox1.Text, ComboBox2.Text, CType(Font_Sty, FontStyle), GraphicsUnit.Point)
             ' Labels are drawn reading top to bottom.
-            axx.FormatFlags = StringFormatFlags.DirectionVertical
+            verticalFormat.FormatFlags = StringFormatFlags.DirectionVertical
             'delta set threshold level ...
             ny = tb_psWidth.Text * 10
             nx = tb_psHeight.Text * 20
-            ity = Int(nS / ny)
-            itx = nS - ity * ny
+            fullWindows = Int(nS / ny)
+            leftoverSamples = nS - fullWindows * ny
             Dim pdIndex(72) As Integer
             'searching every angle interval for the peak, store index of peak
             'at pk integer array of size 72...
-            For pN = 1 To ity
+            For pN = 1 To fullWindows
                 ' Each bin starts at its own first sample; for example, bin 2 with ny = 30 covers
                 ' samples 31 to 60. The strict comparison keeps the earliest sample when counts
                 ' tie.
-                iNP = 1 + ny * (pN - 1)
-                For pK = iNP To ny * pN
-                    If (ps_CPS(iNP) < ps_CPS(pK)) Then iNP = pK
+                maxIndex = 1 + ny * (pN - 1)
+                For pK = maxIndex To ny * pN
+                    If (ps_CPS(maxIndex) < ps_CPS(pK)) Then maxIndex = pK
                 Next pK
                 ' Once set, this handler stays in force for the rest of the procedure, so any
                 ' later error skips the remaining labelling and goes to the message box. The text
                 ' conversions above run before it is set.
                 On Error GoTo ErrorHandler
-                itempNP(pN) = ps_Angle(iNP)
-                uSpacing(pN) = ps_Spacing(iNP)
-                inpCPS(pN) = ps_CPS(iNP)
-                uCPS(pN) = iNP
+                peakAngle(pN) = ps_Angle(maxIndex)
+                peakSpacing(pN) = ps_Spacing(maxIndex)
+                peakCPS(pN) = ps_CPS(maxIndex)
+                peakIndex(pN) = maxIndex
                 'searching last bin region...
             Next pN
-            ' After the loop above, pN holds ity + 1 and pK holds ny * ity + 1, because a VB For
-            ' loop leaves its variable one step past the end. The remainder scan is indexed from
-            ' these values, and its peak takes slot ity + 1, the last one read below.
-            iNP = 1 + pK
-            For pM = (1 + pK) To (itx + pK - 1)
-                If (ps_CPS(iNP) < ps_CPS(pM)) Then iNP = pM
+            ' After the loop above, pN holds fullWindows + 1 and pK holds ny * fullWindows + 1,
+            ' because a VB For loop leaves its variable one step past the end. The remainder scan is indexed from
+            ' these values, and its peak takes slot fullWindows + 1, the last one read below.
+            maxIndex = 1 + pK
+            For pM = (1 + pK) To (leftoverSamples + pK - 1)
+                If (ps_CPS(maxIndex) < ps_CPS(pM)) Then maxIndex = pM
             Next pM
-            itempNP(pN) = ps_Angle(iNP)
-            uSpacing(pN) = ps_Spacing(iNP)
-            inpCPS(pN) = rawCPS(iNP)
-            uCPS(pN) = iNP
+            peakAngle(pN) = ps_Angle(maxIndex)
+            peakSpacing(pN) = ps_Spacing(maxIndex)
+            peakCPS(pN) = rawCPS(maxIndex)
+            peakIndex(pN) = maxIndex
             'end of searching for peak search algorithm...
             n = 1 / StepSize
-            For ix = 1 To (ity + 1)
-                If (inpCPS(ix) > nx) Then
-                    cbx = cbx + 1
+            For ix = 1 To (fullWindows + 1)
+                If (peakCPS(ix) > nx) Then
+                    peakCount = peakCount + 1
                     itemp = ix
-                    ae(cbx) = itempNP(ix)
-                    sg(cbx) = uSpacing(ix)
-                    ct(cbx) = inpCPS(ix)
-                    pW(cbx) = uCPS(ix)
+                    ae(peakCount) = peakAngle(ix)
+                    sg(peakCount) = peakSpacing(ix)
+                    ct(peakCount) = peakCPS(ix)
+                    pW(peakCount) = peakIndex(ix)
                     ' This is half the peak counts, rounded to Integer; 1201 counts gives 600
                     ' because 600.5 rounds to even.
-                    Centeroidz = ct(cbx) / 2
+                    halfHeight = ct(peakCount) / 2
 
                     ' The peak's index is found again by exact angle match, which holds because ae
                     ' was copied from ps_Angle. If nothing matches, the index ends at nS + 1.
-                    For IndexMaxPeak = 1 To nS
-                        If (ae(cbx) = ps_Angle(IndexMaxPeak)) Then Exit For
-                    Next IndexMaxPeak
+                    For peakSample = 1 To nS
+                        If (ae(peakCount) = ps_Angle(peakSample)) Then Exit For
+                    Next peakSample
                     'searching algorithm to find width of the FWHM peak...
-                    For IndexMaxSTG = IndexMaxPeak To IndexMaxPeak - n Step -1
-                        If (Centeroidz > ps_CPS(IndexMaxSTG)) Then Exit For
-                    Next IndexMaxSTG
-                    wL(cbx) = IndexMaxSTG
-                    For IndexMaxSTG = IndexMaxPeak To IndexMaxPeak + n
-                        If (Centeroidz > ps_CPS(IndexMaxSTG)) Then Exit For
-                    Next IndexMaxSTG
-                    wR(cbx) = IndexMaxSTG
+                    For edgeSample = peakSample To peakSample - n Step -1
+                        If (halfHeight > ps_CPS(edgeSample)) Then Exit For
+                    Next edgeSample
+                    wL(peakCount) = edgeSample
+                    For edgeSample = peakSample To peakSample + n
+                        If (halfHeight > ps_CPS(edgeSample)) Then Exit For
+                    Next edgeSample
+                    wR(peakCount) = edgeSample
                 End If
                 'calculate width sigma L&R  of the peak...
-                pW(cbx) = (ps_Angle(wR(cbx)) - ps_Angle(wL(cbx))) - StepSize
+                pW(peakCount) = (ps_Angle(wR(peakCount)) - ps_Angle(wL(peakCount))) - StepSize
             Next ix
             'drop all close spacing peaks.....
-            Dim aK As Integer = 0
-            Dim aPick As Integer
+            Dim mergedCount As Integer = 0
+            Dim pick As Integer
             ' These have 72 slots, matching the 72 rows of result labels.
-            Dim ay(72), as1(72) As Single, i1(72) As Integer, w1(72) As Single
-            For i = 1 To cbx
-                aPick = i
+            Dim mergedAngle(72), mergedSpacing(72) As Single, mergedCPS(72) As Integer, mergedWidth(72) As Single
+            For i = 1 To peakCount
+                pick = i
                 ' inc place holder every time ....
-                aK = aK + 1
+                mergedCount = mergedCount + 1
                 ' Neighbouring peaks whose d-spacings differ by less than 0.1 merge into one,
                 ' keeping the higher counts; on equal counts the first is kept. Raising i skips
                 ' the partner, so merging is pairwise only: in a run of three close peaks, the
                 ' third is compared with the fourth. The last peak has no partner.
-                If (i < cbx AndAlso Math.Abs(sg(i) - sg(i + 1)) < 0.1) Then
-                    If (ct(i) > ct(i + 1)) Then aPick = aPick
-                    If (ct(i + 1) > ct(i)) Then aPick = aPick + 1
+                If (i < peakCount AndAlso Math.Abs(sg(i) - sg(i + 1)) < 0.1) Then
+                    If (ct(i) > ct(i + 1)) Then pick = pick
+                    If (ct(i + 1) > ct(i)) Then pick = pick + 1
                     i = i + 1 ' fast forward...
                 End If
-                ay(aK) = ae(aPick)
-                as1(aK) = sg(aPick)
-                i1(aK) = ct(aPick)
-                w1(aK) = pW(aPick)
+                mergedAngle(mergedCount) = ae(pick)
+                mergedSpacing(mergedCount) = sg(pick)
+                mergedCPS(mergedCount) = ct(pick)
+                mergedWidth(mergedCount) = pW(pick)
             Next i
-            ' This writes the merged list back over positions 1 to aK; entries above aK keep their
-            ' earlier values.
-            For i = 1 To aK
-                ae(i) = ay(i)
-                sg(i) = as1(i)
-                ct(i) = i1(i)
-                pW(i) = w1(i)
+            ' This writes the merged list back over positions 1 to mergedCount; entries above
+            ' mergedCount keep their earlier values.
+            For i = 1 To mergedCount
+                ae(i) = mergedAngle(i)
+                sg(i) = mergedSpacing(i)
+                ct(i) = mergedCPS(i)
+                pW(i) = mergedWidth(i)
             Next i
-            pnPublic = aK
+            pnPublic = mergedCount
             n = 1
             Dim bsum As Integer = -8
             'Set every first position x..., where i, is changing
-            For itemp = 1 To aK
+            For itemp = 1 To mergedCount
                 LAda(itemp).Text = Math.Round(ae(itemp), 3)
                 LAds(itemp).Text = Math.Round(sg(itemp), 3)
                 LAdc(itemp).Text = ct(itemp)
@@ -185,15 +182,15 @@ Partial Public Class Form1
                 ' With pSearchCounter at 0, the table is still filled but only a blank is drawn,
                 ' which is how labels are hidden.
                 If (pSearchCounter = 0) Then
-                    e.Graphics.DrawString(" ", f, Peak_Label_Color, pointStart, axx)
+                    e.Graphics.DrawString(" ", f, Peak_Label_Color, pointStart, verticalFormat)
                 End If
                 If (pSearchCounter = 1) Then
                     ' Str puts a leading space before a positive number.
-                    e.Graphics.DrawString(Str(Math.Round((sg(itemp)), 3)), f, Peak_Label_Color, pointStart, axx)
+                    e.Graphics.DrawString(Str(Math.Round((sg(itemp)), 3)), f, Peak_Label_Color, pointStart, verticalFormat)
                 End If
             Next itemp
             'fill expired array slots with null......
-            For itemp = (aK + 1) To 72
+            For itemp = (mergedCount + 1) To 72
                 LAda(itemp).Text = Nothing
                 LAds(itemp).Text = Nothing
                 LAdc(itemp).Text = Nothing
@@ -208,9 +205,9 @@ ErrorHandler:
     End Sub
 
     Private Sub PeakSearch_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PeakSearch.Click
-        Dim px, py, ix, jp As Integer
+        Dim px, py, jp As Integer
         Dim bmp As Bitmap, g As System.Drawing.Graphics
-        Dim ixx, kx As Integer
+        Dim ixx As Integer
         For jx = 1 To LimitX
             ps_Spacing(jx) = Math.Round((lambda_alpha1 / 2) / _
                 Math.Sin(Angle(jx) / Radian / 2), 5)
