@@ -29,13 +29,13 @@ Partial Module graph_printing
 
         Dim graphFont As Font
 
-        If CStr(Form1.ComboBox3.Text) = "Regular" Then
+        If Form1.ComboBox3.Text = "Regular" Then
             fStyle = 0
         End If
-        If CStr(Form1.ComboBox3.Text) = "Italic" Then
+        If Form1.ComboBox3.Text = "Italic" Then
             fStyle = 2
         End If
-        If CStr(Form1.ComboBox3.Text) = "Bold" Then
+        If Form1.ComboBox3.Text = "Bold" Then
             fStyle = 1
         End If
         ' graphFont is used only for the peak labels. Style text other than Regular, Bold or
@@ -56,13 +56,13 @@ Partial Module graph_printing
             ' Nine interior lines, 55 apart, split the 550-wide frame into ten columns. The outer
             ' lines come from the frame rectangle below.
             For p1 = 55 To 495 Step 55
-                e.Graphics.DrawLine(Pens.LightSkyBlue, CInt(p1 + 141), 108, CInt(p1 + 141), 509)
+                e.Graphics.DrawLine(Pens.LightSkyBlue, p1 + 141, 108, p1 + 141, 509)
             Next
 
             ' Nine lines, 40 apart, split the 401-tall frame into ten rows. Their y values are 148
             ' to 468.
             For p1 = 40 To 360 Step 40
-                e.Graphics.DrawLine(Pens.LightSkyBlue, 141, CInt(p1 + 108), 691, CInt(p1 + 108))
+                e.Graphics.DrawLine(Pens.LightSkyBlue, 141, p1 + 108, 691, p1 + 108)
             Next
 
         End If
@@ -174,14 +174,14 @@ Partial Module graph_printing
             ' threshold are kept, and each gets a width measured where the curve drops to half its
             ' height. Neighbours whose spacing differs by less than 0.1 are then merged. The
             ' survivors fill ae/sg/ct/pW and are printed as vertical labels above the curve.
-            Dim pd_ara1(1000) As Integer, pd_ara2 As Integer, pd_ara3() As Integer
-            Dim pd_ara8(1000) As Single, pd_ara9(1000) As Single, pd_ara6(1000) As Integer
+            Dim peakIndex(1000) As Integer, samplesPerDegree As Integer
+            Dim peakAngle(1000) As Single, peakSpacing(1000) As Single, peakCPS(1000) As Integer
             Dim p1, ps_ThresholdCPS, ps_ScreeningSpacing, a1, a2 As Integer
-            Dim z1, z2, z3, subra, start, stopp As Integer
-            Dim pd_ara7, task_R1, task_R2, temp_int, temp_int2, temp_int3 As Integer
-            Dim sra1(), sra2(), sra4() As Single, sra5() As Integer
-            Dim LAX, LAY As Integer
-            Dim setB As Brush, pointD As PointF
+            Dim peakSample, leftEdge, rightEdge, halfHeight, xOffset, yOffset As Integer
+            Dim maxIndex, fullWindows, leftoverSamples, peakCount, mergedCount, pick As Integer
+            Dim mergedAngle(), mergedSpacing(), mergedWidth() As Single, mergedCPS() As Integer
+            Dim labelX, labelY As Integer
+            Dim labelBrush As Brush, labelPoint As PointF
 
             ' The width text times 10 gives the window length in samples; for example, 2.5 gives
             ' 25. CInt rounds halves to even, so 0.25 gives 2.
@@ -189,92 +189,89 @@ Partial Module graph_printing
             ' A candidate must exceed this count strictly. For example, a height text of 15 gives
             ' 300.
             ps_ThresholdCPS = CInt(CDbl(Form1.tb_psHeight.Text) * 20)
-            ' Int floors, so task_R1 counts only full windows and task_R2 holds the leftover
-            ' samples. Example: nS 1501 with 25-sample windows gives task_R1 = 60 and task_R2 = 1.
-            task_R1 = CInt(Int(nS / ps_ScreeningSpacing))
-            task_R2 = nS - task_R1 * ps_ScreeningSpacing
-            temp_int = 0
+            ' Int floors, so fullWindows counts only full windows and leftoverSamples holds the
+            ' leftover samples. Example: nS 1501 with 25-sample windows gives fullWindows = 60 and
+            ' leftoverSamples = 1.
+            fullWindows = CInt(Int(nS / ps_ScreeningSpacing))
+            leftoverSamples = nS - fullWindows * ps_ScreeningSpacing
+            peakCount = 0
 
-            ' 72 is the capacity of the printed table: three blocks of 24 rows. More than 72
-            ' merged peaks raises an index error and jumps to L0.
-            ReDim pd_ara3(72)
+            For p1 = 1 To fullWindows
+                maxIndex = 1 + ps_ScreeningSpacing * (p1 - 1)
 
-            For p1 = 1 To task_R1
-                pd_ara7 = CInt(1 + ps_ScreeningSpacing * (p1 - 1))
-
-                For a1 = pd_ara7 To ps_ScreeningSpacing * p1
+                For a1 = maxIndex To ps_ScreeningSpacing * p1
 
                     ' The strict comparison keeps the earliest index when several samples share
                     ' the window maximum.
-                    If (ps_CPS(pd_ara7) < ps_CPS(a1)) Then
-                        pd_ara7 = a1
+                    If (ps_CPS(maxIndex) < ps_CPS(a1)) Then
+                        maxIndex = a1
                     End If
 
                 Next
 
-                pd_ara8(p1) = ps_Angle(pd_ara7)
-                pd_ara9(p1) = ps_Spacing(pd_ara7)
-                pd_ara6(p1) = ps_CPS(pd_ara7)
-                pd_ara1(p1) = pd_ara7
+                peakAngle(p1) = ps_Angle(maxIndex)
+                peakSpacing(p1) = ps_Spacing(maxIndex)
+                peakCPS(p1) = ps_CPS(maxIndex)
+                peakIndex(p1) = maxIndex
 
             Next
 
             ' After a VB For loop ends, its counter is one step past the limit. Here a1 =
-            ' ps_ScreeningSpacing * task_R1 + 1 and p1 = task_R1 + 1; for example, with 60 windows
-            ' of 25 samples, a1 = 1501 and p1 = 61. The remainder scan below starts from these
-            ' values. If task_R1 is 0, the window loop never runs, so p1 is 1 and a1 keeps its
+            ' ps_ScreeningSpacing * fullWindows + 1 and p1 = fullWindows + 1; for example, with 60
+            ' windows of 25 samples, a1 = 1501 and p1 = 61. The remainder scan below starts from these
+            ' values. If fullWindows is 0, the window loop never runs, so p1 is 1 and a1 keeps its
             ' initial 0. The remainder's candidate takes slot p1, the last one the filter reads.
-            pd_ara7 = a1 + 1
+            maxIndex = a1 + 1
 
-            For a2 = 1 + a1 To task_R2 + a1 - 1
+            For a2 = 1 + a1 To leftoverSamples + a1 - 1
 
-                If (ps_CPS(pd_ara7) < ps_CPS(a2)) Then
-                    pd_ara7 = a2
+                If (ps_CPS(maxIndex) < ps_CPS(a2)) Then
+                    maxIndex = a2
                 End If
 
             Next a2
 
-            pd_ara8(p1) = ps_Angle(pd_ara7)
-            pd_ara9(p1) = ps_Spacing(pd_ara7)
-            pd_ara6(p1) = rawCPS(pd_ara7)
-            pd_ara1(p1) = pd_ara7
+            peakAngle(p1) = ps_Angle(maxIndex)
+            peakSpacing(p1) = ps_Spacing(maxIndex)
+            peakCPS(p1) = rawCPS(maxIndex)
+            peakIndex(p1) = maxIndex
             ' Samples per degree; for example, StepSize 0.02 gives 50. It limits each half-height
             ' walk to one degree on either side of the peak.
-            pd_ara2 = CInt(1 / StepSize)
+            samplesPerDegree = CInt(1 / StepSize)
 
-            For p1 = 1 To task_R1 + 1
-                If (pd_ara6(p1) > ps_ThresholdCPS) Then
-                    temp_int = temp_int + 1
-                    ae(temp_int) = pd_ara8(p1)
-                    sg(temp_int) = pd_ara9(p1)
-                    ct(temp_int) = pd_ara6(p1)
-                    pW(temp_int) = pd_ara1(p1)
+            For p1 = 1 To fullWindows + 1
+                If (peakCPS(p1) > ps_ThresholdCPS) Then
+                    peakCount = peakCount + 1
+                    ae(peakCount) = peakAngle(p1)
+                    sg(peakCount) = peakSpacing(p1)
+                    ct(peakCount) = peakCPS(p1)
+                    pW(peakCount) = peakIndex(p1)
                     ' This is the half-height level for the width measurement. CInt rounds halves
                     ' to even, so a count of 801 gives 400.
-                    subra = CInt(ct(temp_int) / 2)
+                    halfHeight = CInt(ct(peakCount) / 2)
 
-                    For z1 = 1 To nS
+                    For peakSample = 1 To nS
                         ' This is an exact Single comparison. The peak angle was copied from
                         ' ps_Angle, so it matches the first sample holding that angle. If nothing
-                        ' matches, z1 ends at nS + 1.
-                        If (ae(temp_int) = ps_Angle(z1)) Then Exit For
-                    Next z1
+                        ' matches, peakSample ends at nS + 1.
+                        If (ae(peakCount) = ps_Angle(peakSample)) Then Exit For
+                    Next peakSample
 
                     ' Walks left from the peak until a sample falls below half height, for at most
-                    ' pd_ara2 samples (one degree). If no sample falls below it, VB leaves z2 = z1
-                    ' - pd_ara2 - 1.
-                    For z2 = z1 To z1 - pd_ara2 Step -1
-                        If (subra > ps_CPS(z2)) Then Exit For
-                    Next z2
+                    ' samplesPerDegree samples (one degree). If no sample falls below it, VB leaves
+                    ' leftEdge = peakSample - samplesPerDegree - 1.
+                    For leftEdge = peakSample To peakSample - samplesPerDegree Step -1
+                        If (halfHeight > ps_CPS(leftEdge)) Then Exit For
+                    Next leftEdge
 
-                    wL(temp_int) = z2
+                    wL(peakCount) = leftEdge
 
                     ' Mirror of the left walk. If no sample within one degree drops below half
-                    ' height, z3 ends at z1 + pd_ara2 + 1.
-                    For z3 = z1 To z1 + pd_ara2
-                        If (subra > ps_CPS(z3)) Then Exit For
-                    Next z3
-                    wR(temp_int) = z3
+                    ' height, rightEdge ends at peakSample + samplesPerDegree + 1.
+                    For rightEdge = peakSample To peakSample + samplesPerDegree
+                        If (halfHeight > ps_CPS(rightEdge)) Then Exit For
+                    Next rightEdge
+                    wR(peakCount) = rightEdge
                 End If
 
                 ' This line is outside the If, so it runs for every window, kept or not. For a
@@ -282,65 +279,67 @@ Partial Module graph_printing
                 ' Before any peak is kept it writes index 0. It also replaces the sample index
                 ' stored in pW just above. Example: a wL angle of 29.96, a wR angle of 30.06 and a
                 ' StepSize of 0.02 give 0.10 - 0.02 = 0.08.
-                pW(temp_int) = ps_Angle(wR(temp_int)) - ps_Angle(wL(temp_int)) - StepSize
+                pW(peakCount) = ps_Angle(wR(peakCount)) - ps_Angle(wL(peakCount)) - StepSize
 
             Next p1
 
 
-            temp_int2 = 0
-            ReDim sra1(72), sra2(72), sra5(72), sra4(72)
+            mergedCount = 0
+            ' 72 is the capacity of the printed table: three blocks of 24 rows. More than 72
+            ' merged peaks raises an index error and jumps to L0.
+            ReDim mergedAngle(72), mergedSpacing(72), mergedCPS(72), mergedWidth(72)
 
-            For p1 = 1 To temp_int
+            For p1 = 1 To peakCount
 
-                temp_int3 = p1
-                temp_int2 = temp_int2 + 1
+                pick = p1
+                mergedCount = mergedCount + 1
 
                 ' The test is signed. A pair is treated as one peak whenever the first spacing
                 ' exceeds the next by less than 0.1, and also whenever the next spacing is larger.
                 ' For example, 3.52 and 3.45 differ by 0.07, so they merge. The higher count wins,
                 ' and on equal counts the first peak is kept. The last peak has no partner.
-                If p1 < temp_int AndAlso sg(p1) - sg(p1 + 1) < 0.1 Then
+                If p1 < peakCount AndAlso sg(p1) - sg(p1 + 1) < 0.1 Then
                     If ct(p1) > ct(p1 + 1) Then
-                        temp_int3 = temp_int3
+                        pick = pick
                     End If
                     If ct(p1 + 1) > ct(p1) Then
-                        temp_int3 = temp_int3 + 1
+                        pick = pick + 1
                     End If
                     ' Changing the For counter inside the loop is allowed in VB and skips the
-                    ' partner that was just merged. The upper bound temp_int was fixed when the
+                    ' partner that was just merged. The upper bound peakCount was fixed when the
                     ' loop started, so the loop can end after this jump.
                     p1 = p1 + 1
                 End If
 
-                sra1(temp_int2) = ae(temp_int3)
-                sra2(temp_int2) = sg(temp_int3)
-                sra5(temp_int2) = ct(temp_int3)
-                sra4(temp_int2) = pW(temp_int3)
+                mergedAngle(mergedCount) = ae(pick)
+                mergedSpacing(mergedCount) = sg(pick)
+                mergedCPS(mergedCount) = ct(pick)
+                mergedWidth(mergedCount) = pW(pick)
 
             Next
 
             ' Writes the merged list back over the front of the module arrays. Entries above
-            ' temp_int2 keep their pre-merge values.
-            For p1 = 1 To temp_int2
-                ae(p1) = sra1(p1)
-                sg(p1) = sra2(p1)
-                ct(p1) = sra5(p1)
-                pW(p1) = sra4(p1)
+            ' mergedCount keep their pre-merge values.
+            For p1 = 1 To mergedCount
+                ae(p1) = mergedAngle(p1)
+                sg(p1) = mergedSpacing(p1)
+                ct(p1) = mergedCPS(p1)
+                pW(p1) = mergedWidth(p1)
             Next
 
             ' This is the count after neighbouring peaks were merged.
-            pnPublic = temp_int2
+            pnPublic = mergedCount
 
-            start = 120 + 14
-            stopp = 54 + 14
+            xOffset = 120 + 14
+            yOffset = 54 + 14
 
-            setB = Brushes.Black
-            Dim sr As New StringFormat
+            labelBrush = Brushes.Black
+            Dim verticalFormat As New StringFormat
 
-            ' Vertical direction makes each label read downward from LAY toward its peak.
-            sr.FormatFlags = StringFormatFlags.DirectionVertical
+            ' Vertical direction makes each label read downward from labelY toward its peak.
+            verticalFormat.FormatFlags = StringFormatFlags.DirectionVertical
 
-            For p1 = 1 To temp_int2
+            For p1 = 1 To mergedCount
 
                 set_label_arry.LAda(p1).Text = CStr(Math.Round(ae(p1), 3))
                 set_label_arry.LAds(p1).Text = CStr(Math.Round(sg(p1), 3))
@@ -348,35 +347,35 @@ Partial Module graph_printing
                 set_label_arry.LAdi(p1).Text = CStr(Math.Round(pW(p1), 4))
 
                 ' Label positions always use the full-scan scale (StartAngle, ScanRange), never
-                ' the NumericUpDown range. The start offset is 134, which is 7 units left of the
+                ' the NumericUpDown range. The x offset is 134, which is 7 units left of the
                 ' frame edge at 141. Example: ScanRange 60, StartAngle 10 and a peak at 40 give
-                ' 550/60*30 = 275, so LAX = 409.
-                LAX = CInt(start + Math.Round(RectXYAxis.Width / ScanRange * (ae(p1) - StartAngle), 0))
-                ' stopp + 401 = 469, which is 40 units above the frame bottom at 509, so a label
+                ' 550/60*30 = 275, so labelX = 409.
+                labelX = CInt(xOffset + Math.Round(RectXYAxis.Width / ScanRange * (ae(p1) - StartAngle), 0))
+                ' yOffset + 401 = 469, which is 40 units above the frame bottom at 509, so a label
                 ' starts about 40 units above the top of its peak. Math.Round rounds halves to
                 ' even. Example: ct 800 with YmaxPublic 1600 gives 200.5, which rounds to 200, so
-                ' LAY = 269.
-                LAY = CInt(stopp + RectXYAxis.Height - Math.Round((RectXYAxis.Height / YmaxPublic * ct(p1)), 0))
+                ' labelY = 269.
+                labelY = CInt(yOffset + RectXYAxis.Height - Math.Round((RectXYAxis.Height / YmaxPublic * ct(p1)), 0))
 
                 ' LAdi(24 + p1) is also a width slot. With at most 48 peaks, each such slot is
                 ' later overwritten by peak 24 + p1's width in this loop or cleared by the loop
-                ' below. LAdi therefore holds no LAY values once both loops finish.
-                set_label_arry.LAdi(24 + p1).Text = CStr(LAY)
+                ' below. LAdi therefore holds no labelY values once both loops finish.
+                set_label_arry.LAdi(24 + p1).Text = CStr(labelY)
 
                 ' this is double checking if the label will fit on screen
-                If LAY < 70 Then
-                    LAY = 120
-                    LAX = LAX + 10
+                If labelY < 70 Then
+                    labelY = 120
+                    labelX = labelX + 10
                 End If
 
-                pointD = New PointF(LAX, LAY)
-                e.Graphics.DrawString(CStr(Math.Round(sg(p1), 3)), graphFont, setB, pointD, sr)
+                labelPoint = New PointF(labelX, labelY)
+                e.Graphics.DrawString(CStr(Math.Round(sg(p1), 3)), graphFont, labelBrush, labelPoint, verticalFormat)
 
             Next p1
 
             ' Empties every slot after the last peak up to 72, so rows from an earlier search do
             ' not remain.
-            For p1 = temp_int2 + 1 To 72
+            For p1 = mergedCount + 1 To 72
                 set_label_arry.LAda(p1).Text = Nothing
                 set_label_arry.LAds(p1).Text = Nothing
                 set_label_arry.LAdc(p1).Text = Nothing
