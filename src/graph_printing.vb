@@ -37,8 +37,8 @@ Partial Module graph_printing
     ' Peak table kept by the landscape peak search, sized like its local pk arrays.
     Public pkAngleNew(1000), pkSpNewPublic(1000), pkHWDPublic(1000) As Single
     Public pkCpsPublic(1000), pkWL(1000), pkWR(1000) As Integer
-    ' Characters skipped at the start of printed label texts (Mid$(text, f + 1)).
-    Dim f, g As Integer
+    ' Characters skipped at the start of printed label texts (Mid$(text, portraitSkip + 1)).
+    Dim portraitSkip, landscapeSkip As Integer
 
 
     Public Sub with_details()
