@@ -6,9 +6,6 @@
 Module set_colors
     Public Sub Reset_Panel_Two()
         Dim XT As Integer
-        Dim Bxb As Integer
-        Dim Lyl As Integer
-        Dim Ryr As Integer
 
         Form1.glx2.BackColor = Color.Lavender
         Form1.glx12.BackColor = Color.Lavender
@@ -76,7 +73,6 @@ Module set_colors
         Dim x2Scale As Integer
         Dim y2Scale As Integer
         Dim XPoints As Integer
-        Dim YPoints As Integer
 
 
         ' The factor is angle units per pixel, so x = (Angle(i) - Angle(1)) / factor puts the
@@ -126,9 +122,6 @@ Module set_colors
     End Sub
     Public Sub Reset_Panel_One()
         Dim XT As Integer
-        Dim Bxb As Integer
-        Dim Lyl As Integer
-        Dim Ryr As Integer
         Dim XPoints As Integer
 
         'reset Label glH and glV
@@ -207,10 +200,6 @@ Module set_colors
         drawPen1.Color = Color.Black
         Dim CoWidth As Integer
         Dim CoHeight As Integer
-        Dim x1Scale As Integer
-        Dim y1Scale As Integer
-        Dim x2Scale As Integer
-        Dim y2Scale As Integer
 
         'create the bitmap
         CoWidth = Form1.PictureBox1.Width
@@ -420,10 +409,6 @@ Module set_colors
         'reste graph
         Dim CoWidth As Integer
         Dim CoHeight As Integer
-        Dim x1Scale As Integer
-        Dim y1Scale As Integer
-        Dim x2Scale As Integer
-        Dim y2Scale As Integer
 
         'create the bitmap
         CoWidth = Form1.PictureBox1.Width
