@@ -29,7 +29,7 @@ Partial Public Class Form1
     ''' The graph's right-click menu: Select Background Level chooses the regions that the
     ''' baseline strips, Exit ends the program.
     ''' </summary>
-    Sub munContextMenu_get()
+    Sub mnuContextMenu_get()
         mnuItemSelectBGL.Text = "Select Background Level"
         mnuItemExit.Text = "Exit"
         mnuContextMenu.MenuItems.AddRange(New MenuItem() {mnuItemSelectBGL, mnuItemExit})

@@ -293,7 +293,7 @@ close_file:
         LoginForm1.TopMost = True
 
         'obtain some properties from last session
-        munContextMenu_get()
+        mnuContextMenu_get()
         'Sub routine in startup_settings.vb...
         show_grid()
 

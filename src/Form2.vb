@@ -197,7 +197,7 @@ Public Class Form2
         ' There are 100 steps of about 0.01 seconds each, roughly one second in all. The values 1
         ' to 100 fit the bar's default range of 0 to 100.
         For I = 1 To 100
-            Dim t, n
+            Dim t, n As Double
             t = DateAndTime.Timer
             n = t + 0.01
             Do While DateAndTime.Timer < n And DateAndTime.Timer >= t
