@@ -7,7 +7,7 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     Shared WM_QUERYENDSESSION As Integer = &H11
-    Shared WM_FORMCONTROLMENU As Integer = &H10
+    Shared WM_CLOSE As Integer = &H10
 
     ''' <summary>
     ''' Records each message ID before the base class handles it, so the last message received can

@@ -417,7 +417,7 @@ EndHere:
     End Sub
 
     Private Sub ccBackgroundR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ccBackgroundR.Click
-        pb2()
+        Panel_Two_Background()
     End Sub
 
     Private Sub ccXYScalesR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ccXYScalesR.Click
@@ -441,7 +441,7 @@ EndHere:
     End Sub
 
     Private Sub ccBackgroundL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ccBackgroundL.Click
-        pb1()
+        Panel_One_Background()
     End Sub
 
     Private Sub ccXYScalesL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ccXYScalesL.Click

@@ -228,13 +228,13 @@ Module set_colors
 
 
     End Sub
-    Public Sub pb1()
+    Public Sub Panel_One_Background()
         Form1.ColorDialog1.Color = Color.White
         ' Cancel leaves the background as it was.
         If Form1.ColorDialog1.ShowDialog() = DialogResult.Cancel Then Exit Sub
         Form1.PictureBox1.BackColor = Form1.ColorDialog1.Color
     End Sub
-    Public Sub pb2()
+    Public Sub Panel_Two_Background()
         Form1.ColorDialog1.Color = Color.White
         If Form1.ColorDialog1.ShowDialog() = DialogResult.Cancel Then Exit Sub
         Form1.PictureBox2.BackColor = Form1.ColorDialog1.Color
