@@ -3,10 +3,6 @@ Partial Public Class Form1
 
     'Required by the Windows Form Designer
 
-    ''' <summary>
-    ''' A VB array bound is the highest index, so each of these arrays holds 73 elements, indices 0
-    ''' through 72.
-    ''' </summary>
     Dim pL(72) As Control
     Dim PAL(72) As Single
     Dim PAR(72) As Single

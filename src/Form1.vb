@@ -62,16 +62,8 @@ Partial Public Class Form1
     Friend WithEvents ds1 As System.Windows.Forms.Label
     Friend WithEvents da1 As System.Windows.Forms.Label
     Friend WithEvents PrintDialog1 As System.Windows.Forms.PrintDialog
-    ''' <summary>
-    ''' Value must stay between Minimum and Maximum. Setting it outside that range throws
-    ''' ArgumentOutOfRangeException, so clamp a computed progress value before assigning it.
-    ''' </summary>
     Friend WithEvents ProgressBar1 As System.Windows.Forms.ProgressBar
     Friend WithEvents YR3 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' Lines builds a new array from the whole text on every read, so read it once into a local
-    ''' before looping over a long import.
-    ''' </summary>
     Friend WithEvents InputDataRichTextBox As System.Windows.Forms.RichTextBox
     Friend WithEvents Panel7 As System.Windows.Forms.Panel
     Friend WithEvents Label26 As System.Windows.Forms.Label
@@ -108,10 +100,6 @@ Partial Public Class Form1
     Friend WithEvents Label85 As System.Windows.Forms.Label
     Friend WithEvents Label86 As System.Windows.Forms.Label
     Friend WithEvents PeakSearch As System.Windows.Forms.Button
-    ''' <summary>
-    ''' Text is always a string, so each numeric entry here must be converted before use, and a
-    ''' non-numeric entry has to be handled at that conversion.
-    ''' </summary>
     Friend WithEvents tb_psHeight As System.Windows.Forms.TextBox
     Friend WithEvents tb_psWidth As System.Windows.Forms.TextBox
     Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
@@ -133,16 +121,8 @@ Partial Public Class Form1
     Friend WithEvents ParticleSizeToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DefaultSettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
-    ''' <summary>
-    ''' Dim at class level declares a Private field of Form1. Numeric fields start at 0 and String
-    ''' fields at Nothing until first assigned.
-    ''' </summary>
     Dim m_iMessage As Integer
 
-    ''' <summary>
-    ''' Assigning a Single or Double here rounds half to even, so 2.5 becomes 2. A result above
-    ''' 2,147,483,647 raises OverflowException while integer overflow checks are on.
-    ''' </summary>
     Dim SmoCPS As Integer
     Dim FileNameWE As String
 
@@ -153,9 +133,6 @@ Partial Public Class Form1
     Dim HelpText As String
     Dim i1 As Integer
     Dim addPrintPage As Integer
-    ''' <summary>
-    ''' Both fields read 0 until first assigned, so a read before then gives 0, 0.
-    ''' </summary>
     Dim pb1_x1 As Integer
     Dim pb1_y1 As Integer
     Dim pk_bg As String

@@ -23,9 +23,6 @@ Partial Module graph_printing
     Public task_peak_search As Boolean
 
 
-    ''' <summary>
-    ''' VB array bounds are inclusive, so these hold 1001 elements and the next three hold 73.
-    ''' </summary>
     Public ae(1000) As Single
     Public sg(1000) As Single
     Public ct(1000) As Integer
