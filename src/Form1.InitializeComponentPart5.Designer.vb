@@ -1,8 +1,3 @@
-Imports Scripting
-Imports System.Drawing.Printing
-Imports System.ComponentModel
-Imports System.Drawing.Drawing2D
-
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
