@@ -130,8 +130,8 @@ import_error:
 
         Next X
 
-        ' The loop exits at X = nS-window+1. The last window rows all share one average of points X to
-        ' nS, so the file still has nS rows.
+        ' The loop exits at X = nS-window+1. The last window rows all share one average of points
+        ' X to nS, so the file still has nS rows.
         cps4Smoo = 0
         For j = X To window + X - 1
             cps4Smoo = cps4Smoo + draw_graph.rawCPS(j)

@@ -82,8 +82,9 @@ Partial Public Class Form1
                 'searching last bin region...
             Next pN
             ' After the loop above, pN holds fullWindows + 1 and pK holds ny * fullWindows + 1,
-            ' because a VB For loop leaves its variable one step past the end. The remainder scan is indexed from
-            ' these values, and its peak takes slot fullWindows + 1, the last one read below.
+            ' because a VB For loop leaves its variable one step past the end. The remainder scan is
+            ' indexed from these values, and its peak takes slot fullWindows + 1, the last one read
+            ' below.
             maxIndex = 1 + pK
             For pM = (1 + pK) To (leftoverSamples + pK - 1)
                 If (ps_CPS(maxIndex) < ps_CPS(pM)) Then maxIndex = pM

@@ -208,7 +208,8 @@ skipgraph2:
                 ' After a For loop the counter is one past its end value. Here kCount is
                 ' windowWidth * fullWindows + 1 and lCount is fullWindows + 1. If fullWindows is 0
                 ' the outer loop never runs, kCount keeps its initial 0, and the search below
-                ' starts at index 1. The leftover candidate takes slot lCount, the last one the filter reads.
+                ' starts at index 1. The leftover candidate takes slot lCount, the last one the
+                ' filter reads.
                 maxIndex = kCount + 1
                 For jCount = 1 + kCount To leftoverSamples + kCount - 1
                     If ps_CPS(maxIndex) < ps_CPS(jCount) Then maxIndex = jCount

@@ -216,9 +216,9 @@ Partial Module graph_printing
 
             ' After a VB For loop ends, its counter is one step past the limit. Here a1 =
             ' ps_ScreeningSpacing * fullWindows + 1 and p1 = fullWindows + 1; for example, with 60
-            ' windows of 25 samples, a1 = 1501 and p1 = 61. The remainder scan below starts from these
-            ' values. If fullWindows is 0, the window loop never runs, so p1 is 1 and a1 keeps its
-            ' initial 0. The remainder's candidate takes slot p1, the last one the filter reads.
+            ' windows of 25 samples, a1 = 1501 and p1 = 61. The remainder scan below starts from
+            ' these values. If fullWindows is 0, the window loop never runs, so p1 is 1 and a1 keeps
+            ' its initial 0. The remainder's candidate takes slot p1, the last one the filter reads.
             maxIndex = a1 + 1
 
             For a2 = 1 + a1 To leftoverSamples + a1 - 1
